@@ -58,7 +58,7 @@ Public Class ConfigXML
         If Not IsNothing(xd_app) Then
             xd_app.Save(w)
             cs = cfg.GetSection("applicationSettings/" & AssemblyName & ".My.MySettings")
-            cs.SectionInformation.SetRawXml(sb.ToString)
+            SetSectionValues(cs, xd_app)
         End If
 
         sb = New StringBuilder
@@ -66,7 +66,7 @@ Public Class ConfigXML
         If Not IsNothing(xd_user) Then
             xd_user.Save(w)
             cs = cfg.GetSection("userSettings/" & AssemblyName & ".My.MySettings")
-            cs.SectionInformation.SetRawXml(sb.ToString)
+            SetSectionValues(cs, xd_user)
         End If
         cfg.Save()
     End Sub
@@ -124,6 +124,15 @@ Public Class ConfigXML
     End Sub
 
     'Utility Functions
+    Private Shared Sub SetSectionValues(ByVal cs As ClientSettingsSection, ByVal xd As XmlDocument)
+        'Puts each value into the section's own setting, which Save writes out (raw XML is not saved by every runtime)
+        For Each node As XmlElement In xd.SelectNodes("//setting")
+            Dim se As SettingElement = cs.Settings.Get(node.GetAttribute("name"))
+            If Not IsNothing(se) Then se.Value.ValueXml = node.SelectSingleNode("value")
+        Next
+        cs.SectionInformation.ForceSave = True
+    End Sub
+
     Private Sub LoadSections()
         Dim cs As ConfigurationSection
         cs = cfg.GetSection("applicationSettings/" & AssemblyName & ".My.MySettings")
@@ -151,7 +160,7 @@ Public Class ConfigXML
 
     Private Shared Function String2XMLStringArray(ByVal buf As String) As String
         'Converts string to XMLstring Array type to store in configuration file
-        Dim s() As String = buf.TrimEnd(vbCrLf.ToCharArray).Split(vbCr.ToCharArray)
+        Dim s() As String = buf.TrimEnd(vbCrLf.ToCharArray).Replace(vbCrLf, vbCr).Split(vbCrLf.ToCharArray)
         For i As Integer = 0 To UBound(s)
             s(i) = s(i).Trim(vbLf.ToCharArray)
         Next

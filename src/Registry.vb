@@ -23,6 +23,13 @@ Public Class RegistryKey
     Public Sub New()
     End Sub
 
+    Public Sub New(ByVal Hive As RegistryHive)
+        'opens a predefined local hive; Close leaves it open
+        hKey = New IntPtr(CInt(Hive))
+        RegKeyName = Hive.ToString
+        IsRootHive = True
+    End Sub
+
     Public ReadOnly Property Name() As String
         Get
             'returns just the name of the current key

@@ -293,7 +293,7 @@ Partial Public Class Snoop
   Public Sub GetInternet()
     Dim irow As BRAVONODataSet.InternetRow
     Dim profilename As String
-    Dim pbt As Microsoft.Win32.RegistryKey
+    Dim pbt As RegistryKey
     Dim sUsername As String
     Dim profileOK As Boolean
     If ProfileList.Count > 0 Then
@@ -359,7 +359,7 @@ Partial Public Class Snoop
     'the current user is logged into default profile, not his own specific which is not loaded at the time.
     Dim profilename As String
     Dim sUsername As String
-    Dim pbt As Microsoft.Win32.RegistryKey
+    Dim pbt As RegistryKey
     Dim newAddress As BRAVONODataSet.MappedRow
     Dim ConnectionType As Integer
     Dim ConnectionKey As RegistryKey

@@ -97,7 +97,7 @@ Partial Public Class Snoop
                 rowPC.PC_Timezone = CType(wmiCS("CurrentTimeZone"), Integer)
                 If IsNothing(wmiCS("DomainRole")) Then
                     ' Win98 and other non Win32
-                    Dim regkey As Microsoft.Win32.RegistryKey = reg_hklm.OpenSubKey("System\CurrentControlSet\Services\VxD\VNETSUP", False)
+                    Dim regkey As RegistryKey = reg_hklm.OpenSubKey("System\CurrentControlSet\Services\VxD\VNETSUP", False)
                     If Not IsNothing(regkey) Then
                         If Not IsNothing(regkey.GetValue("Workgroup")) Then
                             Domain = regkey.GetValue("Workgroup").ToString.ToUpper()
@@ -111,7 +111,7 @@ Partial Public Class Snoop
                     ' An empty registry value keeps the WMI name.
                     If (Domain.IndexOf(".") < 0) And (DomainRole <> 0) And (DomainRole <> 2) Then
                         ' Not in a Domain and not a WorkGroup server, we should have some registry entries
-                        Dim regkey As Microsoft.Win32.RegistryKey = reg_hklm.OpenSubKey("SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", False)
+                        Dim regkey As RegistryKey = reg_hklm.OpenSubKey("SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", False)
                         If Not IsNothing(regkey) Then
                             If Not IsNothing(regkey.GetValue("Domain")) Then
                                 Dim rkDomain As String = regkey.GetValue("Domain").ToString
@@ -131,7 +131,7 @@ Partial Public Class Snoop
             Next
 
             rowPC.PC_DSTEnabled = False
-            Dim regkey2 As Microsoft.Win32.RegistryKey = reg_hklm.OpenSubKey("SYSTEM\CurrentControlSet\Control\TimeZoneInformation", False)
+            Dim regkey2 As RegistryKey = reg_hklm.OpenSubKey("SYSTEM\CurrentControlSet\Control\TimeZoneInformation", False)
             If Not IsNothing(regkey2) Then
                 ' The default of 0 yields False when the value is missing. Older systems store
                 ' DaylightBias as binary, so only its first byte is tested; any nonzero value
@@ -227,7 +227,7 @@ Partial Public Class Snoop
 
                 ' The Group Policy state key is tried first; LDAP is searched only when it gave no
                 ' path.
-                Dim regkey3 As Microsoft.Win32.RegistryKey = reg_hklm.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Group Policy\State\Machine", False)
+                Dim regkey3 As RegistryKey = reg_hklm.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Group Policy\State\Machine", False)
                 If Not IsNothing(regkey3) Then
                     If Not IsNothing(regkey3.GetValue("Distinguished-Name")) Then
                         rowPC.PC_ADPath = Left(regkey3.GetValue("Distinguished-Name").ToString, ds.PC.PC_ADPathColumn.MaxLength)
@@ -274,7 +274,7 @@ Partial Public Class Snoop
                 End Try
             End If
 
-            Dim regkey4 As Microsoft.Win32.RegistryKey = reg_hklm.OpenSubKey("SYSTEM\CurrentControlSet\Services\lanmanserver\parameters", False)
+            Dim regkey4 As RegistryKey = reg_hklm.OpenSubKey("SYSTEM\CurrentControlSet\Services\lanmanserver\parameters", False)
             ' Without the lanmanserver key the machine is handled as Win9x, where the comment
             ' value is "comment" instead of "srvcomment".
             If IsNothing(regkey4) Then
@@ -294,7 +294,7 @@ Partial Public Class Snoop
                 regkey4.Close()
             End If
 
-            Dim regkey5 As Microsoft.Win32.RegistryKey = reg_hklm.OpenSubKey("HARDWARE\RESOURCEMAP\Hardware Abstraction Layer", False)
+            Dim regkey5 As RegistryKey = reg_hklm.OpenSubKey("HARDWARE\RESOURCEMAP\Hardware Abstraction Layer", False)
             If Not IsNothing(regkey5) Then
                 ' The first subkey name is taken as the HAL. A key with no subkeys raises an
                 ' exception, and the outer Catch then stores an error row instead of this PC row.
@@ -309,7 +309,7 @@ Partial Public Class Snoop
             End If
             ' When both exist, the SYSVOL folder date overwrites the netlogon.ftl date, so this
             ' order decides which join date is kept.
-            Dim regkey6 As Microsoft.Win32.RegistryKey = reg_hklm.OpenSubKey("System\CurrentControlSet\Services\Netlogon\Parameters", False)
+            Dim regkey6 As RegistryKey = reg_hklm.OpenSubKey("System\CurrentControlSet\Services\Netlogon\Parameters", False)
             If Not IsNothing(regkey6) Then
                 Dim sysvol As String = regkey6.GetValue("SYSVOL", "").ToString
                 If sysvol <> "" Then

@@ -547,7 +547,7 @@ Public Class TextReport
                 sb.AppendLine("Processes")
                 For Each currRow In ds.Processes
                     sb.AppendLine(vbTab & "ProcessID: " & currRow("ProcessID").ToString)
-                    sb.AppendLine(vbTab & vbTab & "Process " & currRow("Process").ToString)
+                    sb.AppendLine(vbTab & vbTab & "Process: " & currRow("Process").ToString)
                     sb.AppendLine(vbTab & vbTab & "Path: " & currRow("Process_Path").ToString)
                     sb.AppendLine(vbTab & vbTab & "Owner: " & currRow("Process_Owner").ToString)
                     sb.AppendLine(vbTab & vbTab & "Memory: " & currRow("Process_Memory").ToString)

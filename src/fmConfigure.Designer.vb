@@ -261,7 +261,7 @@ Partial Class fmConfigure
         '
         Me.cmbErrLogLevel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbErrLogLevel.FormattingEnabled = True
-        Me.cmbErrLogLevel.Items.AddRange(New Object() {"None", "Errors Only", "Full"})
+        Me.cmbErrLogLevel.Items.AddRange(New Object() {"None", "Errors", "Full"})
         Me.cmbErrLogLevel.Location = New System.Drawing.Point(432, 79)
         Me.cmbErrLogLevel.Name = "cmbErrLogLevel"
         Me.cmbErrLogLevel.Size = New System.Drawing.Size(108, 21)
@@ -931,7 +931,7 @@ Partial Class fmConfigure
         '
         Me.cmbPollLogLevel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPollLogLevel.FormattingEnabled = True
-        Me.cmbPollLogLevel.Items.AddRange(New Object() {"None", "Summary", "Summary with Errors", "Full"})
+        Me.cmbPollLogLevel.Items.AddRange(New Object() {"None", "Summary Only", "Errors and Summary", "Full"})
         Me.cmbPollLogLevel.Location = New System.Drawing.Point(414, 103)
         Me.cmbPollLogLevel.Name = "cmbPollLogLevel"
         Me.cmbPollLogLevel.Size = New System.Drawing.Size(130, 21)

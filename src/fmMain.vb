@@ -452,6 +452,7 @@ Public Class fmMain
 
             If My.Settings.DoUserLogin Then
                 worker.ReportProgress(1, "UserLogin")
+                sp.GetUserLogin()
             Else
                 worker.ReportProgress(1, "")
             End If
@@ -588,6 +589,13 @@ Public Class fmMain
                 Dim db As New Database
                 ' RemotePC holds the name from the last collection or the last lookup by PC name.
                 ' Imports and "For this PC" do not change it.
+                ' RecordData deletes the PC's rows and then writes only rows not yet accepted, so
+                ' rows already saved or read back from the database are marked as new again.
+                For Each table As DataTable In ds.Tables
+                    For Each row As DataRow In table.Rows
+                        If row.RowState = DataRowState.Unchanged Then row.SetAdded()
+                    Next
+                Next
                 db.RecordData(ds, RemotePC)
                 Me.Cursor = Cursors.Default
 
@@ -901,9 +909,17 @@ Public Class fmMain
                     Case "Virus"
                         uc = New ucVirus(ds)
                 End Select
+                ' Mono's Binding does not turn a Boolean column into the CheckState a check box
+                ' binds, so those bindings are formatted here.
+                For Each c As Control In uc.Controls
+                    For Each b As Binding In c.DataBindings
+                        If b.PropertyName = "CheckState" Then AddHandler b.Format, AddressOf FormatCheckState
+                    Next
+                Next
 
                 ' Panel2 holds one control at a time. The report control replaces whatever view
-                ' was showing.
+                ' was showing; a replaced report control is disposed.
+                If SplitContainer1.Panel2.HasChildren AndAlso TypeOf SplitContainer1.Panel2.Controls(0) Is UserControl Then SplitContainer1.Panel2.Controls(0).Dispose()
                 SplitContainer1.Panel2.Controls.Clear()
                 uc.Dock = DockStyle.Fill
                 SplitContainer1.Panel2.Controls.Add(uc)
@@ -913,11 +929,17 @@ Public Class fmMain
     End Sub
 
 
+    Private Sub FormatCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value Is DBNull.Value Then e.Value = CheckState.Indeterminate Else e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+    End Sub
+
+
     Private Sub tsmiViewGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiViewGrid.Click
         tsmiViewText.Checked = False
         tsmiViewReport.Checked = False
         CurrentView = Views.GridView
         ' The same grid and text box instances are reused on every switch.
+        If SplitContainer1.Panel2.HasChildren AndAlso TypeOf SplitContainer1.Panel2.Controls(0) Is UserControl Then SplitContainer1.Panel2.Controls(0).Dispose()
         SplitContainer1.Panel2.Controls.Clear()
         dgv.Dock = DockStyle.Fill
         dgv.AllowUserToAddRows = False
@@ -934,6 +956,7 @@ Public Class fmMain
         tsmiViewGrid.Checked = False
         tsmiViewReport.Checked = False
         CurrentView = Views.TextView
+        If SplitContainer1.Panel2.HasChildren AndAlso TypeOf SplitContainer1.Panel2.Controls(0) Is UserControl Then SplitContainer1.Panel2.Controls(0).Dispose()
         SplitContainer1.Panel2.Controls.Clear()
         tbv.Multiline = True
         tbv.ScrollBars = ScrollBars.Both
@@ -976,7 +999,7 @@ Public Class fmMain
             settings.DtdProcessing = System.Xml.DtdProcessing.Prohibit
             settings.XmlResolver = Nothing
             Using reader As System.Xml.XmlReader = System.Xml.XmlReader.Create(OpenFileDialog1.FileName, settings)
-                ds.ReadXml(reader)
+                ds.ReadXml(reader, XmlReadMode.IgnoreSchema)
             End Using
         Catch ex As Exception
             MsgBox("Could not import data from XML file" & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Error")

@@ -18,14 +18,14 @@ Public Class fmPoll_byIP
     Private Structure IP_Parts
         <FieldOffset(0)> _
         Public address As Long          ' 0 - 3
-        <FieldOffset(3)> _
-        Public Right As Byte            ' 3
-        <FieldOffset(2)> _
-        Public middleRight As Byte      ' 2
-        <FieldOffset(1)> _
-        Public middleLeft As Byte       ' 1
         <FieldOffset(0)> _
-        Public Left As Byte             ' 0
+        Public Right As Byte            ' 0
+        <FieldOffset(1)> _
+        Public middleRight As Byte      ' 1
+        <FieldOffset(2)> _
+        Public middleLeft As Byte       ' 2
+        <FieldOffset(3)> _
+        Public Left As Byte             ' 3
 
 
     End Structure

@@ -1,0 +1,22 @@
+Imports System.Net.NetworkInformation
+
+''' <summary>
+''' Pings a PC. l returns the round trip in milliseconds, above 1000 when nothing answers.
+''' </summary>
+Public Class Ping
+    Const TimeOut As Integer = 1000
+
+    Public Function l(ByVal Host As String) As Integer
+        'a new sender each call, so the poll threads can ping at the same time
+        Try
+            Using p As New System.Net.NetworkInformation.Ping
+                Dim reply As PingReply = p.Send(Host, TimeOut)
+                If reply.Status = IPStatus.Success Then Return CInt(reply.RoundtripTime)
+            End Using
+        Catch ex As PingException
+            'the name doesn't resolve or the network can't be reached
+        End Try
+        Return Integer.MaxValue
+    End Function
+
+End Class

@@ -1,0 +1,1 @@
+net use H: \\SRV1\Home\jsmith /persistent:no

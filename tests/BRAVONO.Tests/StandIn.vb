@@ -1,0 +1,17 @@
+' The stand-in network the tests run against, made as the start command makes it: test.sh sources
+' stubs/env.sh (BRAVONO_NETWORK, MONO_EVENTLOG_TYPE, PATH, the Windows variables) and makes the
+' admin-share working folder BRAVONO_SHARE. Every test class joins this collection:
+'     <Collection("StandIn")> Public Class XxxTests
+' so the tests run one after another in that folder, as the program runs in it.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+<CollectionDefinition("StandIn")>
+Public Class StandInCollection
+    Implements ICollectionFixture(Of StandIn)
+End Class
+
+Public Class StandIn
+    Public Sub New()
+        Environment.CurrentDirectory = Environment.GetEnvironmentVariable("BRAVONO_SHARE")
+    End Sub
+End Class
