@@ -4,10 +4,12 @@
 set -e
 cd "$(dirname "$0")"
 bash stubs/setup.sh
+bash stubs/db.sh
+bash stubs/printer.sh
 . stubs/env.sh
 log=$(mktemp)
 set +e
-xvfb-run -a dotnet test tests/BRAVONO.Tests/BRAVONO.Tests.vbproj -nologo 2>&1 | tee "$log"
+xvfb-run -a dotnet test tests/BRAVONO.Tests/BRAVONO.Tests.vbproj -nologo --blame-hang-timeout 5min 2>&1 | tee "$log"
 status=${PIPESTATUS[0]}
 set -e
 summary=$(grep -E '(Passed|Failed)!' "$log" | tail -1)

@@ -365,7 +365,7 @@ Public Class Misc
 
     Private Declare Auto Function ConvertStringSidToSid Lib "advapi32.dll" (ByVal StringSid As String, ByRef Sid As IntPtr) As Boolean
     Private Declare Function OpenProcessToken Lib "advapi32.dll" (ByVal ProcessHandle As IntPtr, ByVal DesiredAccess As Integer, ByRef TokenHandle As IntPtr) As Boolean
-    Private Declare Auto Function LookupPrivilegeValue Lib "advapi32.dll" (ByVal lpSystemName As String, ByVal lpName As String, ByRef lpLuid As Long) As Boolean
+    Private Declare Auto Function LookupPrivilegeValue Lib "advapi32.dll" (<MarshalAs(UnmanagedType.LPTStr)> ByVal lpSystemName As String, ByVal lpName As String, ByRef lpLuid As Long) As Boolean
     Private Declare Function AdjustTokenPrivileges Lib "advapi32.dll" (ByVal TokenHandle As IntPtr, ByVal DisableAllPrivileges As Boolean, ByRef NewState As TOKEN_PRIVILEGES, ByVal BufferLength As Integer, ByVal PreviousState As IntPtr, ByRef ReturnLength As Integer) As Boolean
 
     ''' <summary>

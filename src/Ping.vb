@@ -14,7 +14,9 @@ Public Class Ping
                 If reply.Status = IPStatus.Success Then Return CInt(reply.RoundtripTime)
             End Using
         Catch ex As PingException
-            'the name doesn't resolve or the network can't be reached
+            'the network can't be reached
+        Catch ex As Net.Sockets.SocketException
+            'the name doesn't resolve
         End Try
         Return Integer.MaxValue
     End Function

@@ -500,7 +500,7 @@ nextPhysMD:
           drow_EventSettings.EventSettings_NumEntries = Convert.ToInt32(wmiEvent("NumberOfRecords"))
         End If
 
-        EventSettingsID = Convert.ToInt32(wmiEvent("OverwriteOutDated"))
+        EventSettingsID = CInt(Math.Min(Convert.ToInt64(wmiEvent("OverwriteOutDated")), Integer.MaxValue))
         ' Retention days outside 0..365 are stored as -1.
         If EventSettingsID < 0 Or EventSettingsID > 365 Then
           EventSettingsID = -1  'Including NT 4.0 intial vaue of 4294967295

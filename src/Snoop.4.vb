@@ -274,7 +274,7 @@ Partial Public Class Snoop
           ds.SOS(0).Install_Date = ManagementDateTimeConverter.ToDateTime(wmiItem("InstallDate").ToString)
         End If
       Next
-      If IsNothing(ds.SOS(0).Install_Date) AndAlso Directory.Exists(ConvUNC(RemotePC, SystemRoot)) Then
+      If ds.SOS(0).IsInstall_DateNull AndAlso Directory.Exists(ConvUNC(RemotePC, SystemRoot)) Then
         ds.SOS(0).Install_Date = File.GetCreationTime(ConvUNC(RemotePC, SystemRoot))
         ' Creation times before 1 January 1980 are treated as unusable and replaced by the
         ' folder's last write time.

@@ -218,7 +218,7 @@ Partial Public Class Snoop
                 dr.ID_Mouse = ID
                 dr.Mouse_ID = itm_cnt
                 dr.Mouse = Left(ob("Description").ToString, ds.Mouse.MouseColumn.MaxLength)
-                dr.Mouse_Type = Choose(Convert.ToInt32(ob("PointingType")) + 1, "Other", "Unknown", "Mouse", "Track Ball", "Track Point", "Glide Point", "Touch Pad", "Touch Screen", "Optical Sensor").ToString()
+                dr.Mouse_Type = Choose(Convert.ToInt32(ob("PointingType")), "Other", "Unknown", "Mouse", "Track Ball", "Track Point", "Glide Point", "Touch Pad", "Touch Screen", "Optical Sensor").ToString()
                 dr.Mouse_Buttons = ob("NumberOfButtons")
 
                 If Not IsNothing(ob("DeviceInterface")) Then

@@ -49,6 +49,10 @@ Public Class fmMain
             Me.Close()
         End If
 
+        ' Mono sizes a tool strip text box by its text (none yet, so no width): hold the designed 150.
+        tstbRemotePC.TextBox.MinimumSize = New Size(150, 0)
+        tstbRemotePC.TextBox.MaximumSize = New Size(150, 0)
+
         Try
             ' Set some initial states (saved in the configuration file)
             DoDetails = My.Settings.DefaultDoDetails

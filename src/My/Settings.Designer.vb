@@ -569,7 +569,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("7")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
         Public ReadOnly Property EventsByDay() As Integer
             Get
                 Return CType(Me("EventsByDay"),Integer)

@@ -3,10 +3,11 @@
 '   directory     the domain's computers, tab separated: NetBIOSDomain, DNSDomain, Computer,
 '                 container DN, operatingSystem, operatingSystemVersion, objectSid (empty = absent)
 '   <PC>/accounts a PC's local users, tab separated: Name, SID, FullName, Description, UserFlags
-' WinNT://<domain> holds the domain's computers, WinNT://<PC>,Computer the PC's users (the PC must be
-' reachable: a folder, and no file "refuse" in it). LDAP://[server/]<DN> binds an entry of the tree
-' built from the directory: the domain, its OUs and computers, and CN=Partitions,CN=Configuration
-' with one crossRef per domain. Failures are the COMExceptions ADSI gives.
+'   accounts      the domain's users, in the same form
+' WinNT://<domain> holds the domain's computers and users, WinNT://<PC>,Computer the PC's users (the
+' PC must be reachable: a folder, and no file "refuse" in it). LDAP://[server/]<DN> binds an entry of
+' the tree built from the directory: the domain, its OUs and computers, and
+' CN=Partitions,CN=Configuration with one crossRef per domain. Failures are the COMExceptions ADSI gives.
 Imports System.Collections.Generic
 Imports System.IO
 Imports System.Runtime.InteropServices
@@ -90,7 +91,7 @@ Namespace System.DirectoryServices
                 Next
                 Throw Fail(&H80072030, "There is no such object on the server.")
             End If
-            Throw Fail(&H80005000, "Unknown error (0x80005000)")
+            Throw Fail(&H80005000, "An invalid directory pathname was passed")
         End Function
 
         ' A PC is reached by name; ".", localhost and this machine's name reach the local stand-in PC.
@@ -101,7 +102,7 @@ Namespace System.DirectoryServices
                 folder = IO.File.ReadAllText(Path.Combine(net, "local")).Trim
             End If
             folder = Path.Combine(net, folder.ToUpper)
-            If folder.Contains("..") OrElse Not Directory.Exists(folder) Then Throw Fail(&H80070035, "The network path was not found.")
+            If Not Directory.Exists(folder) Then Throw Fail(&H80070035, "The network path was not found.")
             If IO.File.Exists(Path.Combine(folder, "refuse")) Then Throw Fail(&H80070005, "Access is denied.")
             Dim n As New DirNode("WinNT://" & name & ",Computer", name, "Computer")
             n.DN = folder
@@ -114,22 +115,10 @@ Namespace System.DirectoryServices
                 For Each r As String() In Rows()
                     If r(0).Equals(node.Name, IgnoreCase) Then kids.Add(New DirNode("WinNT://" & r(0) & "/" & r(2), r(2), "Computer"))
                 Next
+                Users(kids, Path.Combine(Network(), "accounts"), node.Name)
             ElseIf node.SchemaClassName = "Computer" AndAlso node.Path.StartsWith("WinNT://") Then
                 If node.DN Is Nothing Then node = Computer(node.Name)
-                Dim file As String = Path.Combine(node.DN, "accounts")
-                If IO.File.Exists(file) Then
-                    For Each line As String In IO.File.ReadAllLines(file)
-                        Dim a() As String = (line & New String(ControlChars.Tab, 4)).Split(ControlChars.Tab)
-                        If a(0).Trim = "" Then Continue For
-                        Dim u As New DirNode("WinNT://" & node.Name & "/" & a(0), a(0), "User")
-                        u.Add("Name", a(0))
-                        u.Add("objectSID", SidBytes(a(1)))
-                        u.Add("FullName", a(2))
-                        u.Add("Description", a(3))
-                        u.Add("UserFlags", CInt(Val(a(4))))
-                        kids.Add(u)
-                    Next
-                End If
+                Users(kids, Path.Combine(node.DN, "accounts"), node.Name)
             ElseIf node.DN IsNot Nothing Then
                 For Each n As DirNode In LdapTree(node.Path.Substring(7, node.Path.IndexOf("/"c, 7) - 7))
                     If Norm(Parent(n.DN)) = Norm(node.DN) Then kids.Add(n)
@@ -137,6 +126,22 @@ Namespace System.DirectoryServices
             End If
             Return kids
         End Function
+
+        ' The users of an accounts file (the domain's is $BRAVONO_NETWORK/accounts).
+        Private Shared Sub Users(ByVal kids As List(Of DirNode), ByVal file As String, ByVal owner As String)
+            If Not IO.File.Exists(file) Then Return
+            For Each line As String In IO.File.ReadAllLines(file)
+                Dim a() As String = (line & New String(ControlChars.Tab, 4)).Split(ControlChars.Tab)
+                If a(0).Trim = "" Then Continue For
+                Dim u As New DirNode("WinNT://" & owner & "/" & a(0), a(0), "User")
+                u.Add("Name", a(0))
+                u.Add("objectSID", SidBytes(a(1)))
+                u.Add("FullName", a(2))
+                u.Add("Description", a(3))
+                u.Add("UserFlags", CInt(Val(a(4))))
+                kids.Add(u)
+            Next
+        End Sub
 
         ' The entries at or below root whose attributes satisfy the filter.
         Friend Shared Function Search(ByVal root As DirNode, ByVal filter As String) As List(Of DirNode)

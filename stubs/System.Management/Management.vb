@@ -1,7 +1,5 @@
 ' Stands in for System.Management (WMI) when the program runs off Windows: the types and members
 ' BRAVONO calls, answered from the stand-in PCs' data under $BRAVONO_NETWORK (see StandInPC.vb).
-Imports System.Runtime.InteropServices
-
 Namespace System.Management
 
     Public Enum ManagementStatus

@@ -87,7 +87,7 @@ Namespace System.Management
         Friend Function Related(ByVal obj As ManagementObject, ByVal relatedClass As String) As List(Of ManagementObject)
             Dim result As New List(Of ManagementObject)
             For Each f As String In Directory.GetFiles(folder, "*.txt")
-                If Not File.ReadAllText(f).Contains(":Ref ") Then Continue For
+                If Not File.ReadAllText(f).Contains(":Ref") Then Continue For
                 For Each assoc As ManagementObject In Load(f)
                     Dim refs As List(Of PropertyData) = assoc.Props.FindAll(Function(p) p.CimType = "Ref" AndAlso p.Value IsNot Nothing)
                     If Not refs.Exists(Function(p) PointsAt(CStr(p.Value), obj)) Then Continue For
@@ -163,10 +163,7 @@ Namespace System.Management
                 pos += 1
                 Return inner
             End If
-            If pos + 2 >= tokens.Count + 0 AndAlso pos + 2 > tokens.Count - 1 + 0 AndAlso pos + 2 <> tokens.Count - 1 Then
-                If pos + 2 > tokens.Count - 1 Then Throw New ManagementException(ManagementStatus.Failed, "Invalid query ")
-            End If
-            If tokens(pos + 1) <> "=" Then Throw New ManagementException(ManagementStatus.Failed, "Invalid query ")
+            If pos + 2 >= tokens.Count OrElse tokens(pos + 1) <> "=" Then Throw New ManagementException(ManagementStatus.Failed, "Invalid query ")
             Dim p As PropertyData = obj.Find(tokens(pos))
             Dim literal As String = tokens(pos + 2)
             pos += 3

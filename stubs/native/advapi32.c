@@ -661,21 +661,18 @@ int LookupAccountName(const char *system, const char *account_name, unsigned cha
 { LOCKED(lookup_name(system, account_name, sid, cbsid, dom, cchdom, use)); }
 
 /* ---- privileges: the token grants every privilege asked for ---- */
-static const char *privileges[] = { "", "", "SeCreateTokenPrivilege", "SeAssignPrimaryTokenPrivilege", "SeLockMemoryPrivilege",
-    "SeIncreaseQuotaPrivilege", "SeMachineAccountPrivilege", "SeTcbPrivilege", "SeSecurityPrivilege",
-    "SeTakeOwnershipPrivilege", "SeLoadDriverPrivilege", "SeSystemProfilePrivilege", "SeSystemtimePrivilege",
-    "SeProfileSingleProcessPrivilege", "SeIncreaseBasePriorityPrivilege", "SeCreatePagefilePrivilege",
-    "SeCreatePermanentPrivilege", "SeBackupPrivilege", "SeRestorePrivilege", "SeShutdownPrivilege", "SeDebugPrivilege" };
+static const struct { const char *name; int64_t luid; } privileges[] = {
+    { "SeSecurityPrivilege", 8 }, { "SeBackupPrivilege", 17 }, { "SeRestorePrivilege", 18 } };
 static int token;
 
 int OpenProcessToken(void *process, int access, void **result) { (void)process; (void)access; *result = &token; return 1; }
 
 int LookupPrivilegeValue(const char *system, const char *name, int64_t *luid)
 {
-    int64_t i;
+    size_t i;
     (void)system;
-    for (i = 2; i < (int64_t)(sizeof privileges / sizeof *privileges); i++)
-        if (name && !strcasecmp(name, privileges[i])) { *luid = i; return 1; }
+    for (i = 0; i < sizeof privileges / sizeof *privileges; i++)
+        if (name && !strcasecmp(name, privileges[i].name)) { *luid = privileges[i].luid; return 1; }
     return fail(ERROR_NO_SUCH_PRIVILEGE);
 }
 

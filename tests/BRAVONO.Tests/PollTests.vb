@@ -1,0 +1,95 @@
+Imports System.Threading.Tasks
+
+' The poll jobs against the stand-in network: each form's list of PCs, and fmPoll_Base's run over
+' a list (ping, Snoop, the database, the poll log at its level). WS7 answers ping on 127.0.10.7;
+' OLDPC1 is a name that resolves to nothing and has no stand-in PC.
+<Collection("StandIn")>
+Public Class PollTests
+
+    Private Shared Function Box(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ' Polls the names as a user does with Poll > by List and returns the poll log (Nothing when
+    ' none was written). The run is over when Cancel turns back into Close and a message box
+    ' gives the totals; the box is closed as the user closes it.
+    Private Shared Function Poll(ByVal names As String, ByVal level As Integer, ByVal ping As Boolean) As String
+        Dim log As String = Path.Combine(Path.GetTempPath, "BRAVONO_poll_test.txt")
+        File.Delete(log)
+        Using f As New fmPoll_byList
+            f.Show()
+            Box(Of TextBox)(f, "tbList").Text = names
+            Box(Of TextBox)(f, "tbLogfile").Text = log
+            Box(Of ComboBox)(f, "cmbLogLevel").SelectedIndex = level
+            Box(Of CheckBox)(f, "cbPing").Checked = ping
+            Dim close As Button = Box(Of Button)(f, "bnClose")
+            Box(Of Button)(f, "bnStart").PerformClick()
+            Dim timeout As Date = Now.AddMinutes(5)
+            Do Until (close.Text = "Close" AndAlso Application.OpenForms.Count > 1) OrElse Now > timeout
+                Application.DoEvents()
+                Threading.Thread.Sleep(100)
+            Loop
+            Dim boxes As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot f).ToList
+            Assert.NotEmpty(boxes)
+            For Each b As Form In boxes
+                b.Invoke(New MethodInvoker(AddressOf b.Close))
+            Next
+        End Using
+        If Not File.Exists(log) Then Return Nothing
+        Return File.ReadAllText(log)
+    End Function
+
+    <Fact>
+    Public Sub PollByListPollsThePCsThatAnswer()
+        Dim log As String = Poll("WS7" & vbCrLf & "OLDPC1", 3, True)
+        Assert.Matches("(?m) WS7$", log)
+        Assert.Contains(" OLDPC1 Didn't answer a ping", log)
+        Assert.Contains("Successfully scanned 1 out of 2 PCs", log)
+    End Sub
+
+    <Fact>
+    Public Sub PollLogHoldsWhatItsLevelAsksFor()
+        Assert.Null(Poll("OLDPC1", 0, False))
+        Dim summary As String = Poll("OLDPC1", 1, False)
+        Assert.Contains("Successfully scanned 0 out of 1 PCs", summary)
+        Assert.DoesNotContain("OLDPC1", summary)
+        Assert.Matches("(?m)^OLDPC1 Initialize Error: ", Poll("OLDPC1", 2, False))
+        Assert.Matches("(?m)^\S.* OLDPC1 Initialize Error: ", Poll("OLDPC1", 3, False))
+    End Sub
+
+    <Fact>
+    Public Sub PollByFileListsTheFilesNames()
+        Dim list As String = Path.GetTempFileName
+        File.WriteAllLines(list, {"; the stand-in PCs", "WS7", "", "OLDPC1"})
+        Using f As New fmPoll_byFile
+            Box(Of TextBox)(f, "tbFile").Text = list
+            Assert.Equal({"WS7", "OLDPC1"}, f.GetPCList())
+        End Using
+        File.Delete(list)
+    End Sub
+
+    <Fact>
+    Public Sub PollByIPListsTheRangeLessItsExclusions()
+        Using f As New fmPoll_byIP
+            Box(Of TextBox)(f, "tbInclude").Text = "127.0.10.7-127.0.10.10"
+            Box(Of TextBox)(f, "tbExclude").Text = "127.0.10.9"
+            ' made on another thread, so that a range grown to billions fails instead of hanging
+            Dim list As Task(Of String()) = Task.Run(Function() f.GetPCList())
+            Assert.True(list.Wait(10000), "the range did not expand to a few addresses")
+            Assert.Equal({"127.0.10.7", "127.0.10.8", "127.0.10.10"}, list.Result)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PollByBrowseListsTheDomainsPCs()
+        Using f As New fmPoll_byBrowse
+            f.Show()
+            Dim domain As ComboBox = Box(Of ComboBox)(f, "cmbDomain")
+            Assert.Contains("STANDIN", domain.Items.Cast(Of String))
+            domain.Text = "STANDIN"
+            Box(Of TextBox)(f, "tbFilter").Text = ""
+            Assert.Equal({"WS7", "XP1", "OLDPC1", "SRV1", "DENIED1"}, f.GetPCList())
+        End Using
+    End Sub
+
+End Class
