@@ -4,7 +4,9 @@
 set -e
 cd "$(dirname "$0")"
 bash stubs/setup.sh
-bash stubs/db.sh
+# the tests' own database, apart from the one ./start.sh uses
+export BRAVONO_PGPORT=5498
+bash stubs/db.sh /var/tmp/bravono-pg-tests
 bash stubs/printer.sh
 . stubs/env.sh
 log=$(mktemp)

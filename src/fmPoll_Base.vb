@@ -26,7 +26,17 @@ Public Class fmPoll_Base
         Public Winform As fmPoll_Base
     End Class
 
+    ' Mono scales all the controls each time AutoScaleDimensions is set, so a derived form's designer would
+    ' scale this form's controls a second time: on Mono the layout is held until Load, to scale them once.
+    Private Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
+    Public Sub New()
+        If OnMono Then Me.SuspendLayout()
+        InitializeComponent()
+    End Sub
+
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If OnMono Then Me.ResumeLayout(False)
         'Limit the pool size to the maximum number of concurrent threads
         System.Threading.ThreadPool.GetMaxThreads(maxThreads, portThreads)
         ' The pool-size choice is limited to the pool's current maximum, read above.
