@@ -1416,7 +1416,12 @@ Public Class fmMain
     End Sub
 
     Private Sub tsmi_HelpIndex_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmi_HelpIndex.Click
-        Help.ShowHelpIndex(Me, "BRAVONO.chm")
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            ' Mono's ShowHelpIndex does nothing: open the file, whose viewer shows its index
+            Help.ShowHelp(Me, "BRAVONO.chm")
+        Else
+            Help.ShowHelpIndex(Me, "BRAVONO.chm")
+        End If
     End Sub
 
 
