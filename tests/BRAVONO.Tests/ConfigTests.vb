@@ -29,10 +29,6 @@ Public Class ConfigTests
         Return CType(Activator.CreateInstance(GetType(Misc).Assembly.GetType("BRAVONO.My.MySettings"), True), ApplicationSettingsBase)
     End Function
 
-    Private Shared Function Box(Of T As Control)(ByVal f As Control, ByVal name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
     Private Shared Function LoadedDialog() As fmConfigure
         ' as Setup > Configure opens it: the other programs' tab disabled, then LoadDefaults
         Dim f As New fmConfigure

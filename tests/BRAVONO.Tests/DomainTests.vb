@@ -6,10 +6,6 @@ Imports System.Runtime.InteropServices
 <Collection("StandIn")>
 Public Class DomainTests
 
-    Private Shared Function Box(Of T As Control)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
     ' Poll > by AD's list, as the form makes it from its inputs.
     Private Shared Function ByAD(ByVal domain As String, ByVal ou As String, ByVal filter As String, ByVal serversOnly As Boolean) As String()
         Using f As New fmPoll_byAD

@@ -17,10 +17,6 @@ Public Class FilesTests
         Return ds
     End Function
 
-    Private Shared Function Rows(Of T As DataRow)(ByVal dt As DataTable) As IEnumerable(Of T)
-        Return dt.Rows.Cast(Of T)()
-    End Function
-
     Private Shared Function Startup(ByVal ds As BRAVONODataSet, ByVal name As String) As BRAVONODataSet.StartupRow
         Return Rows(Of BRAVONODataSet.StartupRow)(ds.Startup).Single(Function(r) r.Startup_Name = name)
     End Function

@@ -6,10 +6,6 @@ Imports System.Threading.Tasks
 <Collection("StandIn")>
 Public Class PollTests
 
-    Private Shared Function Box(Of T As Control)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
     ' Polls the names as a user does with Poll > by List and returns the poll log (Nothing when
     ' none was written). The run is over when Cancel turns back into Close and a message box
     ' gives the totals; the box is closed as the user closes it.

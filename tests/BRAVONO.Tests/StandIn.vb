@@ -15,3 +15,18 @@ Public Class StandIn
         Environment.CurrentDirectory = Environment.GetEnvironmentVariable("BRAVONO_SHARE")
     End Sub
 End Class
+
+' Helpers the test classes share.
+Friend Module StandInHelpers
+
+    ' a control of a form or dialog, found by name
+    Friend Function Box(Of T As Control)(ByVal f As Control, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ' a typed table's rows (the generated tables are not generic)
+    Friend Function Rows(Of T As DataRow)(ByVal dt As DataTable) As IEnumerable(Of T)
+        Return dt.Rows.Cast(Of T)()
+    End Function
+
+End Module

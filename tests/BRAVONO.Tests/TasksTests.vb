@@ -1,7 +1,6 @@
 Imports System.ComponentModel
 Imports System.Data
 Imports System.Linq
-Imports System.Reflection
 Imports System.Windows.Forms
 
 ' Scheduled tasks (Snoop.GetTasks: the task service of a version 6 PC, the legacy job interface of
@@ -16,10 +15,6 @@ Public Class TasksTests
             sp.GetTasks()
         End Using
         Return ds.Tasks
-    End Function
-
-    Private Shared Function Rows(Of T As DataRow)(ByVal dt As DataTable) As IEnumerable(Of T)
-        Return dt.Rows.Cast(Of T)()
     End Function
 
     Private Shared Function Task(ByVal dt As BRAVONODataSet.TasksDataTable, ByVal name As String) As BRAVONODataSet.TasksRow
@@ -93,24 +88,19 @@ Public Class TasksTests
         Assert.Equal("Deleted", Rows(Of BRAVONODataSet.VirusRow)(ds.Virus).Single(Function(r) r.Virus_Name = "W32.Downadup.B").Virus_Action)
     End Sub
 
-    ' a control of the form (WithEvents, so a property)
-    Private Shared Function Member(ByVal f As fmMain, ByVal name As String) As Object
-        Return GetType(fmMain).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-    End Function
-
     <Fact>
     Public Sub CollectingThisPCRecordsTheLoggedOnUser()
         ' Do it with the Remote PC box empty, as the user starts it
         Using f As New fmMain
             f.Show()
-            Dim worker As BackgroundWorker = CType(Member(f, "BackgroundWorker1"), BackgroundWorker)
-            CType(Member(f, "tsbDoit"), ToolStripItem).PerformClick()
+            Dim worker As BackgroundWorker = CType(DatabaseTests.Field(f, "BackgroundWorker1"), BackgroundWorker)
+            CType(DatabaseTests.Field(f, "tsbDoit"), ToolStripItem).PerformClick()
             Dim until As DateTime = Now.AddMinutes(2)
             Do While worker.IsBusy And Now < until
                 Application.DoEvents()
                 Threading.Thread.Sleep(20)
             Loop
-            Dim ds As BRAVONODataSet = CType(GetType(fmMain).GetField("ds", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), BRAVONODataSet)
+            Dim ds As BRAVONODataSet = CType(DatabaseTests.Field(f, "ds"), BRAVONODataSet)
             Assert.False(worker.IsBusy)
             Dim login As BRAVONODataSet.UserLoginRow = Rows(Of BRAVONODataSet.UserLoginRow)(ds.UserLogin).Single()
             Assert.Equal("STANDIN", login.AcctDomain)
