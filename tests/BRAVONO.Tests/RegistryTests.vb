@@ -9,14 +9,6 @@ Public Class RegistryTests
     Private Const jsmith As String = "S-1-5-21-400000000-500000000-600000000-1105"
     Private Const WS7Admin As String = "S-1-5-21-100000001-100000002-100000003-500"
 
-    ' a row of the table matches
-    Private Shared Function Has(ByVal table As Data.DataTable, ByVal match As Func(Of Object, Boolean)) As Boolean
-        For Each r As Object In table.Rows
-            If match(r) Then Return True
-        Next
-        Return False
-    End Function
-
     <Fact>
     Public Sub LocalCollectionFillsTheRegistryTablesAndUnmountsTheHivesItMounted()
         Dim ds As New BRAVONODataSet

@@ -24,6 +24,14 @@ Friend Module StandInHelpers
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
 
+    ' a row of the table matches
+    Friend Function Has(ByVal table As DataTable, ByVal match As Func(Of Object, Boolean)) As Boolean
+        For Each r As Object In table.Rows
+            If match(r) Then Return True
+        Next
+        Return False
+    End Function
+
     ' a typed table's rows (the generated tables are not generic)
     Friend Function Rows(Of T As DataRow)(ByVal dt As DataTable) As IEnumerable(Of T)
         Return dt.Rows.Cast(Of T)()

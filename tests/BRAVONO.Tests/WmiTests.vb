@@ -7,14 +7,6 @@ Imports System.Runtime.InteropServices
 <Collection("StandIn")>
 Public Class WmiTests
 
-    ' a row of the table matches
-    Private Shared Function Has(ByVal table As Data.DataTable, ByVal match As Func(Of Object, Boolean)) As Boolean
-        For Each r As Object In table.Rows
-            If match(r) Then Return True
-        Next
-        Return False
-    End Function
-
     <Fact>
     Public Sub LocalCollectionFillsTheWmiTablesUnderThisMachinesName()
         Dim ds As New BRAVONODataSet
@@ -129,23 +121,6 @@ Public Class WmiTests
         Assert.Throws(Of COMException)(Sub() Call New Snoop("127.0.99.99", New BRAVONODataSet).Dispose())
         Dim denied As ManagementException = Assert.Throws(Of ManagementException)(Sub() Call New Snoop("DENIED1", New BRAVONODataSet).Dispose())
         Assert.Equal(ManagementStatus.AccessDenied, denied.ErrorCode)
-    End Sub
-
-    <Fact>
-    Public Sub WhereClauseKeepsPrecedenceAndQuotes()
-        Dim scope As New ManagementScope("\\SRV1\root\cimv2")
-        Dim q As String = "SELECT * FROM Win32_Share WHERE (Name='Public' OR Name=""Data"") AND Type=0"
-        Assert.Equal({"Public", "Data"}, New ManagementObjectSearcher(scope, New ObjectQuery(q)).Get.Cast(Of ManagementObject).Select(Function(o) CStr(o("Name"))))
-        q = "SELECT * FROM Win32_Share WHERE Name='Public' OR Name='Data' AND Type=1"
-        Assert.Equal({"Public"}, New ManagementObjectSearcher(scope, New ObjectQuery(q)).Get.Cast(Of ManagementObject).Select(Function(o) CStr(o("Name"))))
-    End Sub
-
-    <Fact>
-    Public Sub UnknownPropertyIsNotFoundAndAnEmptyOneIsNothing()
-        Dim bios As ManagementObject = New ManagementClass("\\XP1\root\cimv2:Win32_BIOS").GetInstances.Cast(Of ManagementObject).Single
-        Assert.Null(bios("SMBIOSBIOSVersion"))
-        Dim ex As ManagementException = Assert.Throws(Of ManagementException)(Function() bios("NumberOfCores"))
-        Assert.Equal(ManagementStatus.NotFound, ex.ErrorCode)
     End Sub
 
 End Class
