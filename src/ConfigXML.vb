@@ -128,7 +128,10 @@ Public Class ConfigXML
         'Puts each value into the section's own setting, which Save writes out (raw XML is not saved by every runtime)
         For Each node As XmlElement In xd.SelectNodes("//setting")
             Dim se As SettingElement = cs.Settings.Get(node.GetAttribute("name"))
-            If Not IsNothing(se) Then se.Value.ValueXml = node.SelectSingleNode("value")
+            Dim v As XmlElement = node.SelectSingleNode("value")
+            ' Mono workaround: Mono saves an empty <value></value> indented, as a line break and spaces
+            If v.InnerXml = "" Then v.IsEmpty = True
+            If Not IsNothing(se) Then se.Value.ValueXml = v
         Next
         cs.SectionInformation.ForceSave = True
     End Sub

@@ -46,6 +46,8 @@ Public Class ConfigTests
         ' list lines as the dialog's box gives them (a line typed here ends in LF alone), plus its CR
         cfg.SetValue(ConfigXML.Section.Application, "FileInfoList", "C:\a.dll" & vbCrLf & "C:\b.sys" & vbLf & "C:\c.ini" & vbCr)
         cfg.SetValue(ConfigXML.Section.User, "DefaultView", "Report")
+        ' a box emptied in the dialog
+        cfg.SetValue(ConfigXML.Section.Application, "NameFilter", "")
         cfg.SaveSettings()
 
         Using f As fmConfigure = LoadedDialog()
@@ -55,6 +57,7 @@ Public Class ConfigTests
         End Using
         Dim restarted As ApplicationSettingsBase = NextStart()
         Assert.False(CBool(restarted("DoAccounts")))
+        Assert.Equal("", restarted("NameFilter"))
         Assert.Equal({"C:\a.dll", "C:\b.sys", "C:\c.ini"}, CType(restarted("FileInfoList"), Specialized.StringCollection).Cast(Of String))
     End Sub
 
