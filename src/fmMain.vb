@@ -1366,6 +1366,9 @@ Public Class fmMain
     Private Sub PrintPage(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
         Dim linesPerPage As Single = 0
         Dim count As Int32 = 0
+        ' Mono workaround: Mono's printer page draws in points, not in the hundredths of an inch of
+        ' MarginBounds and GetHeight that a Windows printer page draws in (one Graphics for all pages)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then ev.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
         Dim leftMargin As Single = ev.MarginBounds.Left
         Dim topMargin As Single = ev.MarginBounds.Top
 

@@ -2,6 +2,7 @@ Imports System.Data
 Imports System.Data.Common
 Imports System.Diagnostics
 Imports System.Linq
+Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 
 ' The main window's exports on a collection: XML (with and without schema) and its import, the
@@ -103,24 +104,55 @@ Public Class ExportTests
         Assert.Contains(vbTab & "QFE: KB976902", IO.File.ReadAllText(file))
     End Sub
 
+    ' The text of each page of a PDF (pdftotext, with options), ligatures spelled out
+    Private Shared Function PdfText(ByVal pdf As String, ByVal options As String) As String
+        Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", options & " """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Return Regex.Replace(p.StandardOutput.ReadToEnd, "[\uFB00-\uFB04]", Function(m) {"ff", "fi", "fl", "ffi", "ffl"}(AscW(m.Value) - &HFB00))
+    End Function
+
+    ' The non-blank lines, spaces folded (the report's Now line left out)
+    Private Shared Function Lines(ByVal text As String) As String()
+        Return text.Split({vbCr, vbLf, vbFormFeed}, StringSplitOptions.None).Select(Function(l) Regex.Replace(l, "\s+", " ").Trim).Where(Function(l) l <> "" And Not l.StartsWith("Report Date:")).ToArray
+    End Function
+
     <Fact>
     Public Sub PrintWritesAPdfOfTheReport()
+        ' every line in order, inside the margins of the page, portrait and landscape as Page Setup sets it
         Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before As Integer = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf").Length, 0)
-        Using m As fmMain = Main(Collected())
-            Assert.Null(DatabaseTests.Click(m, "tsmiFilePrint"))
-        End Using
-        Dim pdf As String = Nothing
-        For i As Integer = 1 To 60
-            If Directory.Exists(folder) AndAlso Directory.GetFiles(folder, "*.pdf").Length > before Then
-                pdf = Directory.GetFiles(folder, "*.pdf").OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last
-                Exit For
-            End If
-            Threading.Thread.Sleep(500)
+        For Each landscape As Boolean In {False, True}
+            Dim before As Integer = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf").Length, 0)
+            Dim report As String, page As Drawing.Printing.PageSettings
+            Using m As fmMain = Main(Collected())
+                page = CType(DatabaseTests.Field(m, "PrintDocument1"), Drawing.Printing.PrintDocument).DefaultPageSettings
+                page.Landscape = landscape
+                Assert.Null(DatabaseTests.Click(m, "tsmiFilePrint"))
+                report = New TextReport(DatabaseTests.Field(m, "ds")).PrepareReport(DatabaseTests.Field(m, "DoDetails"))
+            End Using
+            Dim pdf As String = Nothing
+            For i As Integer = 1 To 60
+                If Directory.Exists(folder) AndAlso Directory.GetFiles(folder, "*.pdf").Length > before Then
+                    pdf = Directory.GetFiles(folder, "*.pdf").OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last
+                    Exit For
+                End If
+                Threading.Thread.Sleep(500)
+            Next
+            Assert.NotNull(pdf)
+            Assert.Equal(Lines(report), Lines(PdfText(pdf, "")))
+            ' each word's box in points (1/72 inch) on its page; the margins are in hundredths of an inch
+            Dim width, height As Double
+            For Each w As Match In Regex.Matches(PdfText(pdf, "-bbox"), "<page width=""([\d.]+)"" height=""([\d.]+)""|xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""([\d.]+)""")
+                If w.Groups(1).Success Then
+                    width = CDbl(w.Groups(1).Value)
+                    height = CDbl(w.Groups(2).Value)
+                    Assert.Equal(landscape, width > height)
+                    Continue For
+                End If
+                Assert.InRange(CDbl(w.Groups(3).Value), page.Margins.Left * 0.72 - 1, width)
+                Assert.InRange(CDbl(w.Groups(5).Value), 0, width - page.Margins.Right * 0.72)
+                ' a line starts inside them (the last one may end past the bottom margin, by less than a line)
+                Assert.InRange(CDbl(w.Groups(4).Value), page.Margins.Top * 0.72 - 1, height - page.Margins.Bottom * 0.72)
+            Next
         Next
-        Assert.NotNull(pdf)
-        Dim text As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Assert.Contains("Name: EXPTEST", text.StandardOutput.ReadToEnd)
     End Sub
 
     <Fact>
