@@ -212,6 +212,8 @@ Public Class Misc
         End Try
     End Function
 
+    Private Shared ReadOnly ErrorLogLock As New Object
+
     ''' <summary>
     ''' Appends one block per exception in the InnerException chain, outermost first. Nothing is
     ''' written when the log path setting is empty or the configured level is below DetailLevel, so
@@ -253,13 +255,16 @@ Public Class Misc
         Loop
 
         Try
-            ' FileMode.Append creates the file if it is missing, but not its folder.
-            Dim badf As New IO.FileStream(ErrorLogFileName, IO.FileMode.Append)
-            Dim errout As New IO.StreamWriter(badf)
-            errout.WriteLine(sb.ToString)
-            errout.WriteLine("")
-            errout.Close()
-            badf.Close()
+            ' The poll threads log at once, and the file takes one writer at a time.
+            SyncLock ErrorLogLock
+                ' FileMode.Append creates the file if it is missing, but not its folder.
+                Dim badf As New IO.FileStream(ErrorLogFileName, IO.FileMode.Append)
+                Dim errout As New IO.StreamWriter(badf)
+                errout.WriteLine(sb.ToString)
+                errout.WriteLine("")
+                errout.Close()
+                badf.Close()
+            End SyncLock
         Catch em As Exception
             myA = System.Reflection.Assembly.GetExecutingAssembly
             ' An entry point declared in a type deriving directly from Object, such as a module's

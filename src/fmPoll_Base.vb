@@ -30,6 +30,16 @@ Public Class fmPoll_Base
     ' scale this form's controls a second time: on Mono the layout is held until Load, to scale them once.
     Private Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
+    ' Mono's drawing library corrupts its memory when a poll thread draws a control while the form's own
+    ' thread paints: what the poll threads do to the form is queued to the form's thread. A form
+    ' already closed has no thread to queue to, and its controls draw nothing.
+    Private Sub OnFormThread(ByVal action As MethodInvoker)
+        Try
+            If IsHandleCreated Then BeginInvoke(action) Else action()
+        Catch ex As InvalidOperationException
+        End Try
+    End Sub
+
     Public Sub New()
         If OnMono Then Me.SuspendLayout()
         InitializeComponent()
@@ -188,9 +198,11 @@ Public Class fmPoll_Base
                     tw = Nothing
                 End If
 
-                bnStart.Enabled = True
-                bnViewLog.Enabled = True
-                bnClose.Text = "Close"
+                OnFormThread(Sub()
+                                 bnStart.Enabled = True
+                                 bnViewLog.Enabled = True
+                                 bnClose.Text = "Close"
+                             End Sub)
                 Exit Sub
             End If
             ' Waits up to 3,600,000 ms (one hour) per PC, in list order. Cancellation is only
@@ -202,7 +214,7 @@ Public Class fmPoll_Base
         ' Puts back the worker-thread limit read before polling began.
         System.Threading.ThreadPool.SetMaxThreads(maxThreads, portThreads)
         sWatch.Stop()
-        Timer1.Enabled = False
+        OnFormThread(Sub() Timer1.Enabled = False)
 
         'Save the time run, and close the current logfile
         If Not IsNothing(tw) Then
@@ -214,12 +226,14 @@ Public Class fmPoll_Base
             tw = Nothing
         End If
 
-        bnStart.Enabled = True
-        bnViewLog.Enabled = True
-        bnClose.Text = "Close"
-        tbStatus.Text = "Poll Complete"
-        tbRemaining.Text = ""
-        MsgBox("Successfully scanned " & SuccessCount & " out of " & TotalCount & " PCs", MsgBoxStyle.OkOnly)
+        OnFormThread(Sub()
+                         bnStart.Enabled = True
+                         bnViewLog.Enabled = True
+                         bnClose.Text = "Close"
+                         tbStatus.Text = "Poll Complete"
+                         tbRemaining.Text = ""
+                         MsgBox("Successfully scanned " & SuccessCount & " out of " & TotalCount & " PCs", MsgBoxStyle.OkOnly)
+                     End Sub)
 
     End Sub
     ''' <summary>
@@ -269,7 +283,7 @@ Public Class fmPoll_Base
         Try
 
             'Increment our "started" progress bar
-            bgParameters.Winform.pbStarted.Increment(1)
+            bgParameters.Winform.OnFormThread(Sub() bgParameters.Winform.pbStarted.Increment(1))
 
             'If we want to ping the polled computer, then do so... otherwise skip
             If PingValidation = True Then
@@ -393,7 +407,7 @@ Public Class fmPoll_Base
             End If
         Finally
             'Set our "completed" progress bar
-            bgParameters.Winform.pbCompleted.Increment(1)
+            bgParameters.Winform.OnFormThread(Sub() bgParameters.Winform.pbCompleted.Increment(1))
             ' An Exit Sub inside the Try still runs this block. Every PC counts once toward
             ' TotalCount and pbCompleted, including unpingable, failed and aborted ones; only the
             ' full path reaches SuccessCount.

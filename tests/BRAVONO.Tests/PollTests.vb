@@ -7,8 +7,9 @@ Imports System.Threading.Tasks
 Public Class PollTests
 
     ' Polls the names as a user does with Poll > by List and returns the poll log (Nothing when
-    ' none was written). The run is over when Cancel turns back into Close and a message box
-    ' gives the totals; the box is closed as the user closes it.
+    ' none was written). The run is over when a message box gives the totals, on the form's own
+    ' thread like all that the poll threads do to the form (Mono's drawing breaks when a poll thread
+    ' draws); the box is closed as the user closes it.
     Private Shared Function Poll(ByVal names As String, ByVal level As Integer, ByVal ping As Boolean) As String
         Dim log As String = Path.Combine(Path.GetTempPath, "BRAVONO_poll_test.txt")
         File.Delete(log)
@@ -18,18 +19,26 @@ Public Class PollTests
             Box(Of TextBox)(f, "tbLogfile").Text = log
             Box(Of ComboBox)(f, "cmbLogLevel").SelectedIndex = level
             Box(Of CheckBox)(f, "cbPing").Checked = ping
-            Dim close As Button = Box(Of Button)(f, "bnClose")
+            Dim totals As Form = Nothing, onPollThread As Boolean
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   totals = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x IsNot f)
+                                   If totals Is Nothing Then Return
+                                   t.Stop()
+                                   onPollThread = totals.InvokeRequired
+                                   totals.BeginInvoke(New MethodInvoker(AddressOf totals.Close))
+                               End Sub
+            t.Start()
             Box(Of Button)(f, "bnStart").PerformClick()
             Dim timeout As Date = Now.AddMinutes(5)
-            Do Until (close.Text = "Close" AndAlso Application.OpenForms.Count > 1) OrElse Now > timeout
+            Do Until totals IsNot Nothing OrElse Now > timeout
                 Application.DoEvents()
                 Threading.Thread.Sleep(100)
             Loop
-            Dim boxes As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot f).ToList
-            Assert.NotEmpty(boxes)
-            For Each b As Form In boxes
-                b.Invoke(New MethodInvoker(AddressOf b.Close))
-            Next
+            t.Dispose()
+            Assert.NotNull(totals)
+            Assert.False(onPollThread, "the totals box was shown from a poll thread")
+            Assert.Equal("Close", Box(Of Button)(f, "bnClose").Text)
         End Using
         If Not File.Exists(log) Then Return Nothing
         Return File.ReadAllText(log)
