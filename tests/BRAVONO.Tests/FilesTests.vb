@@ -7,7 +7,7 @@ Imports System.Linq
 <Collection("StandIn")>
 Public Class FilesTests
 
-    Private Shared Function Collect(ByVal pc As String, ByVal ParamArray jobs() As Action(Of Snoop)) As BRAVONODataSet
+    Friend Shared Function Collect(ByVal pc As String, ByVal ParamArray jobs() As Action(Of Snoop)) As BRAVONODataSet
         Dim ds As New BRAVONODataSet
         Using sp As New Snoop(pc, ds)
             For Each job As Action(Of Snoop) In jobs

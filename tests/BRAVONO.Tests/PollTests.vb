@@ -83,11 +83,7 @@ Public Class PollTests
             Assert.True(list.Wait(10000), "the range did not expand to a few addresses")
             Assert.Equal({"127.0.10.7", "127.0.10.8", "127.0.10.10"}, list.Result)
             ' a PC polled by its address reaches its files as by name (\\127.0.10.8\C$\...)
-            Dim ds As New BRAVONODataSet
-            Using sp As New Snoop(list.Result(1), ds)
-                sp.GetAdmins()
-                sp.GetProfiles()
-            End Using
+            Dim ds As BRAVONODataSet = FilesTests.Collect(list.Result(1), Sub(sp) sp.GetAdmins(), Sub(sp) sp.GetProfiles())
             Assert.False(ds.Profiles.FindByID_ProfileProfile(ds.SOS(0).ID, "C:\Users\admin1").IsProfile_LastLoadNull)
         End Using
     End Sub
