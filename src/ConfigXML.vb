@@ -118,7 +118,7 @@ Public Class ConfigXML
                     String2XMLStringArray(value) & _
                     vbCr & "        </value>"
             Else
-                node.InnerXml = "<value>" & value & "</value>"
+                node.InnerXml = "<value>" & System.Security.SecurityElement.Escape(value) & "</value>"
             End If
         End If
     End Sub

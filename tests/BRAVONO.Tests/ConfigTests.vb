@@ -46,8 +46,9 @@ Public Class ConfigTests
         ' list lines as the dialog's box gives them (a line typed here ends in LF alone), plus its CR
         cfg.SetValue(ConfigXML.Section.Application, "FileInfoList", "C:\a.dll" & vbCrLf & "C:\b.sys" & vbLf & "C:\c.ini" & vbCr)
         cfg.SetValue(ConfigXML.Section.User, "DefaultView", "Report")
-        ' a box emptied in the dialog
+        ' a box emptied in the dialog, and a path with a character XML escapes
         cfg.SetValue(ConfigXML.Section.Application, "NameFilter", "")
+        cfg.SetValue(ConfigXML.Section.Application, "ErrorLog", "C:\R&D\errors.txt")
         cfg.SaveSettings()
 
         Using f As fmConfigure = LoadedDialog()
@@ -58,6 +59,7 @@ Public Class ConfigTests
         Dim restarted As ApplicationSettingsBase = NextStart()
         Assert.False(CBool(restarted("DoAccounts")))
         Assert.Equal("", restarted("NameFilter"))
+        Assert.Equal("C:\R&D\errors.txt", restarted("ErrorLog"))
         Assert.Equal({"C:\a.dll", "C:\b.sys", "C:\c.ini"}, CType(restarted("FileInfoList"), Specialized.StringCollection).Cast(Of String))
     End Sub
 
