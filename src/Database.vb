@@ -218,15 +218,21 @@ Public Class Database
         Dim sc As New StringCollection
 
         con.Open()
-        cmd.Connection = con
-        cmd.CommandText = sql
-        dr = cmd.ExecuteReader()
+        Try
+            cmd.Connection = con
+            cmd.CommandText = sql
+            dr = cmd.ExecuteReader()
 
-        Do While dr.Read()
-            sc.Add(dr.GetString(0))
-        Loop
-
-        con.Close()
+            Try
+                Do While dr.Read()
+                    sc.Add(dr.GetString(0))
+                Loop
+            Finally
+                dr.Close()
+            End Try
+        Finally
+            con.Close()
+        End Try
 
         If sc.Count > 0 Then
             Dim s(sc.Count - 1) As String
