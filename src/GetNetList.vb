@@ -122,7 +122,9 @@ Class GetNetList
                     sc_return.Add(src.Name)
                 End If
             End If
+            src.Dispose()
         Next
+        dme.Dispose()
 
         If sc_return.Count > 0 Then
             ReDim ret(sc_return.Count - 1)
@@ -156,7 +158,8 @@ Class GetNetList
         End With
 
         Filter = Filter.ToUpper()
-        For Each res In Srch.FindAll
+        Using results As SearchResultCollection = Srch.FindAll
+        For Each res In results
             pcde = res.GetDirectoryEntry()
             PCName = pcde.Properties("CN").Value.ToString
             If Filter = "" OrElse Filter = PCName.ToUpper Or PCName.ToUpper Like Filter Then
@@ -174,6 +177,9 @@ Class GetNetList
                 End If
             End If
         Next
+        End Using
+        Srch.Dispose()
+        ouDE.Dispose()
 
         If sc_return.Count > 0 Then
             ReDim ret(sc_return.Count - 1)
@@ -228,6 +234,7 @@ Class GetNetList
         BufferSize = 16384
         ' A single 16384-byte buffer is reused for every batch.
         lpBuffer = Runtime.InteropServices.Marshal.AllocHGlobal(BufferSize)
+        Try
 
         '*** Keep calling EnumResource until result = No_More_Items
         Do
@@ -264,10 +271,12 @@ Class GetNetList
 
         Loop While (result <> ERROR_NO_MORE_ITEMS)
 
+        Finally
         'Free the Allocated memory
         Runtime.InteropServices.Marshal.FreeHGlobal(lpBuffer)
-        ' The handle is closed only after the last batch has been read.
+        ' The handle is closed after the last batch has been read or when a nested level fails.
         WNetCloseEnum(hEnum)
+        End Try
 
     End Sub
 

@@ -7,6 +7,7 @@ Imports System.Collections.Generic
 Namespace System.DirectoryServices
 
     Public Class DirectoryEntry
+        Implements IDisposable
         Private adsPath As String
         Private node As DirNode
 
@@ -60,6 +61,11 @@ Namespace System.DirectoryServices
                 Return New PropertyCollection(Bound().Props)
             End Get
         End Property
+
+        ' Lets go of the bound entry; a later use binds it again.
+        Public Sub Dispose() Implements IDisposable.Dispose
+            node = Nothing
+        End Sub
     End Class
 
     Public Class DirectoryEntries

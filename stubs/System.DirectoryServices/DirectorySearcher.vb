@@ -7,6 +7,7 @@ Imports System.Collections.Generic
 Namespace System.DirectoryServices
 
     Public Class DirectorySearcher
+        Implements IDisposable
         Private root As DirectoryEntry
         Private searchFilter As String = "(objectClass=*)"
         Private size As Integer
@@ -49,10 +50,15 @@ Namespace System.DirectoryServices
             Next
             Return Nothing
         End Function
+
+        ' The search root is the caller's, and stays open.
+        Public Sub Dispose() Implements IDisposable.Dispose
+            root = Nothing
+        End Sub
     End Class
 
     Public Class SearchResultCollection
-        Implements IEnumerable
+        Implements IEnumerable, IDisposable
         Private results As New List(Of SearchResult)
 
         Friend Sub New(ByVal nodes As List(Of DirNode))
@@ -64,6 +70,10 @@ Namespace System.DirectoryServices
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return results.GetEnumerator
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            results.Clear()
+        End Sub
     End Class
 
     Public Class SearchResult
