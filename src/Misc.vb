@@ -115,7 +115,9 @@ Public Class Misc
 
             ' Names longer than NAME_SIZE make the lookup fail, which returns "". On success nLen
             ' and dLen hold the characters written, so Left drops the space padding.
-            If Not LookupAccountSid(RemotePC, KeySID, nBuff, nLen, dBuff, dLen, intUse) Then
+            Dim LookedUp As Boolean = LookupAccountSid(RemotePC, KeySID, nBuff, nLen, dBuff, dLen, intUse)
+            ReleaseSid(KeySID)
+            If Not LookedUp Then
                 Return ""
             Else
                 If dLen > 0 Then
@@ -370,6 +372,7 @@ Public Class Misc
 
     Private Declare Auto Function ConvertStringSidToSid Lib "advapi32.dll" (ByVal StringSid As String, ByRef Sid As IntPtr) As Boolean
     Private Declare Function OpenProcessToken Lib "advapi32.dll" (ByVal ProcessHandle As IntPtr, ByVal DesiredAccess As Integer, ByRef TokenHandle As IntPtr) As Boolean
+    Private Declare Function CloseHandle Lib "kernel32.dll" (ByVal hObject As IntPtr) As Boolean
     Private Declare Auto Function LookupPrivilegeValue Lib "advapi32.dll" (<MarshalAs(UnmanagedType.LPTStr)> ByVal lpSystemName As String, ByVal lpName As String, ByRef lpLuid As Long) As Boolean
     Private Declare Function AdjustTokenPrivileges Lib "advapi32.dll" (ByVal TokenHandle As IntPtr, ByVal DisableAllPrivileges As Boolean, ByRef NewState As TOKEN_PRIVILEGES, ByVal BufferLength As Integer, ByVal PreviousState As IntPtr, ByRef ReturnLength As Integer) As Boolean
 
@@ -435,6 +438,7 @@ Public Class Misc
     Private Declare Function GetSidSubAuthorityCount Lib "advapi32.dll" (ByVal pSid As IntPtr) As IntPtr
     Private Declare Function GetSidSubAuthority Lib "advapi32.dll" (ByVal pSid As IntPtr, ByVal nSubAuthority As Integer) As IntPtr
     Private Declare Function AllocateAndInitializeSid Lib "advapi32.dll" (ByRef pIdentifierAuthority As SID_IDENTIFIER_AUTHORITY, ByVal nSubAuthorityCount As Byte, ByVal dwSubAuthority0 As Integer, ByVal dwSubAuthority1 As Integer, ByVal dwSubAuthority2 As Integer, ByVal dwSubAuthority3 As Integer, ByVal dwSubAuthority4 As Integer, ByVal dwSubAuthority5 As Integer, ByVal dwSubAuthority6 As Integer, ByVal dwSubAuthority7 As Integer, ByRef pSid As IntPtr) As Boolean
+    Private Declare Function FreeSid Lib "advapi32.dll" (ByVal pSid As IntPtr) As IntPtr
 
     Private Declare Auto Function LookupAccountSid Lib "advapi32.dll" (ByVal lpSystemName As String, ByVal lpSid As IntPtr, ByVal lpName As String, ByRef cchName As Integer, ByVal lpReferenceDomainName As String, ByRef cchReferencedDomainName As Integer, ByRef peUse As Integer) As Boolean
 
@@ -479,9 +483,19 @@ Public Class Misc
         If ptr = IntPtr.Zero Then
             Return sid_string
         Else
-            Return SidToName(RemotePC, ptr)
+            Dim ReturnVal As String = SidToName(RemotePC, ptr)
+            ReleaseSid(ptr)
+            Return ReturnVal
         End If
     End Function
+    Private Shared Sub ReleaseSid(ByVal sid As IntPtr)
+        If sid = IntPtr.Zero Then Return
+        If Environment.OSVersion.Version.Major = 4 Then
+            FreeSid(sid)
+        Else
+            Marshal.FreeHGlobal(sid)
+        End If
+    End Sub
     Private Shared Function SIDtoString(ByVal sid As IntPtr) As String
         Dim str As IntPtr
         ' ConvertSidToStringSid does not exist before Windows 2000, so OS major version 4 takes
@@ -537,13 +551,13 @@ Public Class Misc
 
         ' The decimal branch reads only bytes 2-5 of the big-endian authority, so {0,0,0,0,0,5}
         ' gives "S-1-5".
-        If mySID_IDENTIFIER_AUTHORITY.Value(0) <> 0 And mySID_IDENTIFIER_AUTHORITY.Value(1) <> 0 Then
-            sb.AppendFormat("0x{0:x2}" & mySID_IDENTIFIER_AUTHORITY.Value(0))
-            sb.AppendFormat("x{0:x2}" & mySID_IDENTIFIER_AUTHORITY.Value(1))
-            sb.AppendFormat("x{0:x2}" & mySID_IDENTIFIER_AUTHORITY.Value(2))
-            sb.AppendFormat("x{0:x2}" & mySID_IDENTIFIER_AUTHORITY.Value(3))
-            sb.AppendFormat("x{0:x2}" & mySID_IDENTIFIER_AUTHORITY.Value(4))
-            sb.AppendFormat("x{0:x2}" & mySID_IDENTIFIER_AUTHORITY.Value(5))
+        If mySID_IDENTIFIER_AUTHORITY.Value(0) <> 0 Or mySID_IDENTIFIER_AUTHORITY.Value(1) <> 0 Then
+            sb.AppendFormat("0x{0:x2}", mySID_IDENTIFIER_AUTHORITY.Value(0))
+            sb.AppendFormat("x{0:x2}", mySID_IDENTIFIER_AUTHORITY.Value(1))
+            sb.AppendFormat("x{0:x2}", mySID_IDENTIFIER_AUTHORITY.Value(2))
+            sb.AppendFormat("x{0:x2}", mySID_IDENTIFIER_AUTHORITY.Value(3))
+            sb.AppendFormat("x{0:x2}", mySID_IDENTIFIER_AUTHORITY.Value(4))
+            sb.AppendFormat("x{0:x2}", mySID_IDENTIFIER_AUTHORITY.Value(5))
         Else
             value = mySID_IDENTIFIER_AUTHORITY.Value(5)
             value = value + mySID_IDENTIFIER_AUTHORITY.Value(4) * 256
@@ -996,11 +1010,11 @@ Public Class Misc
                 Next
             End If
             foo = Split(ip, ":")
-            If UBound(foo) = 5 Then
+            If UBound(foo) = 7 Then
                 sb.Length = 0
-                For i As Integer = 0 To 5
+                For i As Integer = 0 To 7
                     sb.Append(foo(i).PadLeft(4, "0"c))
-                    If i <> 5 Then sb.Append(":")
+                    If i <> 7 Then sb.Append(":")
                 Next
             End If
         End If
@@ -1165,7 +1179,6 @@ Public Class Misc
                     Parent = c.GetValue("DisplayName", "").ToString
                     c.Close()
                 End If
-            End If
             a = b.OpenSubKey("Patches", False, RegOptions)
             If Not IsNothing(a) Then
                 For Each KeySub2 In a.GetSubKeyNames
@@ -1210,6 +1223,7 @@ Public Class Misc
                 a.Close()
             End If
             b.Close()
+            End If
         Next
         axe.Close()
     End Sub
@@ -1297,6 +1311,7 @@ Public Class Misc
         tkhtoken = IntPtr.Zero
 
         If Not OpenProcessToken(tkhprocess, TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, tkhtoken) Then Return False
+        Try
 
         'Get LUID for restore privilege
         fdwrestore = 0
@@ -1332,6 +1347,9 @@ Public Class Misc
         If Not AdjustTokenPrivileges(tkhtoken, False, tp, 0, IntPtr.Zero, rv) Then Return False
 
         Return True
+        Finally
+            CloseHandle(tkhtoken)
+        End Try
     End Function
 
 End Class
