@@ -181,8 +181,12 @@ Public Class RegistryKey
         Else
             Do
                 ' Reset each pass for the same reason as in GetSubKeyNames.
-                StrLen = MAX_REG_KEYNAME_SIZE + 1
+                StrLen = StrBuff.Capacity
                 Ret = RegEnumValue(hKey, Count, StrBuff, StrLen, IntPtr.Zero, IntPtr.Zero, IntPtr.Zero, IntPtr.Zero)
+                If Ret = ERROR_MORE_DATA Then
+                    StrBuff = New StringBuilder(StrBuff.Capacity * 2)
+                    Continue Do
+                End If
                 If Ret Then Exit Do
                 strValues.Add(StrBuff.ToString)
                 Count += 1
@@ -263,9 +267,9 @@ Public Class RegistryKey
     Public Sub SetValue(ByVal Name As String, ByVal Value As Object, ByVal RegType As RegistryValueKind)
         'sets the value of the specified key field
         Dim NewValue As IntPtr, DataSize As Integer, RetVal As Integer, bytVal As Byte(), PinHandle As GCHandle
-        ' &H20006 holds the KEY_SET_VALUE and KEY_CREATE_SUB_KEY bits. Keys from
+        ' &H6 holds the KEY_SET_VALUE and KEY_CREATE_SUB_KEY bits. Keys from
         ' OpenRemoteBaseKey carry Permissions 0, so writing to them always throws here.
-        If CBool(Permissions And &H20006) = False Then Throw New System.ApplicationException("Cannot write to registry key")
+        If CBool(Permissions And &H6) = False Then Throw New System.ApplicationException("Cannot write to registry key")
         'did the programmer specify the Registry type?  If not, try to figure it out based on datatype of 'Value'.
         If RegType = RegistryValueKind.Unknown Then
             ' A Nothing Value fails here with NullReferenceException. Other types fall to Else
