@@ -377,9 +377,9 @@ AddTask:
                         Else
                             For i As Integer = 1 To 12
                                 Dim j As Integer = CInt(2 ^ (i - 1))
-                                ' WeekdayName is given FirstDayOfWeek.System, so which day bit 0
-                                ' names follows the system's first day of the week.
-                                If (j And MonthlyTrig.DaysOfWeek) > 0 Then TriggerString += " " & WeekdayName(i, True, FirstDayOfWeek.System) & ","
+                                ' WeekdayName is given FirstDayOfWeek.Sunday, so bit 0 names
+                                ' Sunday whatever the system's first day of the week is.
+                                If (j And MonthlyTrig.DaysOfWeek) > 0 Then TriggerString += " " & WeekdayName(i, True, FirstDayOfWeek.Sunday) & ","
                             Next
                         End If
                         TriggerString = TriggerString.TrimEnd(",")
@@ -403,7 +403,7 @@ AddTask:
                         Else
                             For i As Integer = 1 To 12
                                 Dim j As Integer = CInt(2 ^ (i - 1))
-                                If (j And WeeklyTrig.DaysOfWeek) > 0 Then TriggerString += WeekdayName(i, True, FirstDayOfWeek.System) & ","
+                                If (j And WeeklyTrig.DaysOfWeek) > 0 Then TriggerString += WeekdayName(i, True, FirstDayOfWeek.Sunday) & ","
                             Next
                         End If
                         TriggerString = TriggerString.TrimEnd(",")
@@ -424,6 +424,7 @@ AddTask:
                 td.Task_Schedule = Left(TriggerString.Trim.TrimEnd(";"), dt.Task_ScheduleColumn.MaxLength)
             End If
             ActionString = ""
+            Dim ExecIndex As Integer = 0
             For Each a In t.Definition.Actions
                 Select Case a.Type
                     Case TaskScheduler._TASK_ACTION_TYPE.TASK_ACTION_EXEC
@@ -436,18 +437,19 @@ AddTask:
                         ' Task XML elements are in this default namespace, so XPath must use a
                         ' bound prefix or no node will match.
                         xm.AddNamespace("tsk", "http://schemas.microsoft.com/windows/2004/02/mit/task")
-                        Dim mn = xd.SelectSingleNode("//tsk:Exec/tsk:Command", xm)
+                        Dim mn = xd.SelectSingleNode("(//tsk:Exec)[" & CStr(ExecIndex + 1) & "]/tsk:Command", xm)
                         Dim s As String = ""
                         ' A missing Command node leaves s as "", and Arguments are added after one
                         ' space only when that node exists.
                         If Not IsNothing(mn) Then
                             s = mn.InnerXml
                         End If
-                        mn = xd.SelectSingleNode("//tsk:Exec/tsk:Arguments", xm)
+                        mn = xd.SelectSingleNode("(//tsk:Exec)[" & CStr(ExecIndex + 1) & "]/tsk:Arguments", xm)
                         If Not IsNothing(mn) Then
                             s &= " " & mn.InnerXml
                         End If
                         ActionString &= s & "; "
+                        ExecIndex += 1
                     Case TaskScheduler._TASK_ACTION_TYPE.TASK_ACTION_SEND_EMAIL
                         ActionString += "Email; "
                     Case TaskScheduler._TASK_ACTION_TYPE.TASK_ACTION_SHOW_MESSAGE
