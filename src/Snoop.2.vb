@@ -25,7 +25,7 @@ Partial Public Class Snoop
                 dummy = regKey.GetValue("AUOptions", 0)
                 ' Choose is 1-based, so the stored value is shifted by one: 0 gives "Unknown" and
                 ' 4 gives "Auto Install".
-                drAutoUpdate.AutoUpdate_Options = Choose(dummy + 1, "Unknown", "Disabled", "Notify Only", "Download", "Auto Install").ToString
+                drAutoUpdate.AutoUpdate_Options = If(Choose(dummy + 1, "Unknown", "Disabled", "Notify Only", "Download", "Auto Install"), "Unknown").ToString
                 regKey.Close()
             End If
             regKey = reg_hklm.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate", False)
