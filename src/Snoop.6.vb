@@ -59,7 +59,7 @@ Partial Public Class Snoop
                 ' Workstation", 4.0 and "Service Pack 6" give "Windows NT Workstation 4.0 SP 6".
                 If OSName.StartsWith("Microsoft Windows NT") Then
                     ' hacks for NT 4.0 etc.
-                    ds.SOS(0).OS = Left(Replace(OSName, "Microsoft ", "") & " " & Format(OSVer, "0.0") & " " & Trim(Replace(wmiOS("csdversion").ToString, "Service Pack", "SP")), ds.OS.OSColumn.MaxLength)
+                    ds.SOS(0).OS = Left(Replace(OSName, "Microsoft ", "") & " " & Format(OSVer, "0.0") & " " & Trim(Replace(OSSP, "Service Pack", "SP")), ds.OS.OSColumn.MaxLength)
                 Else
                     ds.SOS(0).OS = Left(Replace(OSName, "Microsoft ", "") & " " & Trim(Replace(OSSP, "Service Pack", "SP")), ds.OS.OSColumn.MaxLength)
                 End If
@@ -101,8 +101,8 @@ Partial Public Class Snoop
                     If Not IsNothing(regkey) Then
                         If Not IsNothing(regkey.GetValue("Workgroup")) Then
                             Domain = regkey.GetValue("Workgroup").ToString.ToUpper()
-                            regkey.Close()
                         End If
+                        regkey.Close()
                     End If
                 Else
                     Domain = wmiCS("Domain").ToString
@@ -118,8 +118,8 @@ Partial Public Class Snoop
                                 If rkDomain <> "" Then
                                     Domain = rkDomain
                                 End If
-                                regkey.Close()
                             End If
+                            regkey.Close()
                         End If
                     End If
                 End If
@@ -210,6 +210,7 @@ Partial Public Class Snoop
             wmi.Path.RelativePath = "Win32_SystemEnclosure"
             For Each objSE As ManagementObject In wmi.GetInstances
                 Dim chassis As UInt16() = objSE("ChassisTypes")
+                If IsNothing(chassis) Then Continue For
                 For Each chas As UShort In chassis
                     ' Several enclosures or chassis codes are joined with ", ".
                     If strChassis <> "" Then strChassis = strChassis & ", "
@@ -231,23 +232,26 @@ Partial Public Class Snoop
                 If Not IsNothing(regkey3) Then
                     If Not IsNothing(regkey3.GetValue("Distinguished-Name")) Then
                         rowPC.PC_ADPath = Left(regkey3.GetValue("Distinguished-Name").ToString, ds.PC.PC_ADPathColumn.MaxLength)
-                        regkey3.Close()
                     End If
+                    regkey3.Close()
                 End If
 
                 If rowPC.IsPC_ADPathNull Then
                     Try
-                        Dim rootEntry As New DirectoryEntry("LDAP://" & Domain)
+                        Using rootEntry As New DirectoryEntry("LDAP://" & Domain)
                         Dim compSearcher As DirectorySearcher
                         Dim compSearchResult As SearchResult = Nothing
                         ' The search matches the computer object's cn against MachineName. A
                         ' COMException leaves PC_ADPath null.
                         compSearcher = New DirectorySearcher(rootEntry, "(&(objectclass=computer)(cn=" & MachineName & "))")
+                        Using compSearcher
                         compSearchResult = compSearcher.FindOne
 
                         If Not IsNothing(compSearchResult) Then
                             rowPC.PC_ADPath = Left(compSearchResult.Properties("distinguishedName")(0).ToString, ds.PC.PC_ADPathColumn.MaxLength)
                         End If
+                        End Using
+                        End Using
                     Catch ex As System.Runtime.InteropServices.COMException
                     End Try
                 End If
@@ -283,8 +287,8 @@ Partial Public Class Snoop
                 If Not IsNothing(regkey4) Then
                     If Not IsNothing(regkey4.GetValue("comment")) Then
                         rowPC.PC_Comment = Left(regkey4.GetValue("comment").ToString, ds.PC.PC_CommentColumn.MaxLength)
-                        regkey4.Close()
                     End If
+                    regkey4.Close()
                 End If
             Else
                 ' NT etc
@@ -393,6 +397,19 @@ Partial Public Class Snoop
                         If Not skip Then
                             Dim tSD As ManagementBaseObject = tObj("Descriptor") ' Win32_SecurityDescriptor
                             Dim tD() As ManagementBaseObject = tSD("DACL") ' Win32_ACE
+                            If IsNothing(tD) Then
+                                ' A null DACL grants everyone full control
+                                Dim rowNull As BRAVONODataSet.PermissionsRow = ds.Permissions.NewPermissionsRow
+                                rowNull.ID_Perm = ID
+                                rowNull.Perm_ID = Counter
+                                rowNull.Perm_Target = tName
+                                rowNull.Perm_Type = "Allow"
+                                rowNull.Perm_Name = "Everyone"
+                                rowNull.Perm_Permission = "Full Control"
+                                ds.Permissions.AddPermissionsRow(rowNull)
+                                Counter = Counter + 1
+                                tD = New ManagementBaseObject() {}
+                            End If
 
                             Dim i As ManagementBaseObject ' Win32_ACE
 
