@@ -114,9 +114,11 @@ Partial Public Class Snoop
                 Dim profileList_key As RegistryKey = reg_hklm.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\ProfileList", False)
                 If Not IsNothing(profileList_key) Then
                     Dim userProfileCount As Integer = 0			'Start a counter for Number of users
+                    Try
                     For Each sid In profileList_key.GetSubKeyNames				'Look at all subkeys
                         Dim Flags As Integer				'"Flags" value indicates what the UP is
                         Dim sid_key As RegistryKey = profileList_key.OpenSubKey(sid, False)	'Open subkey
+                        Try
                         Flags = CInt(sid_key.GetValue("Flags", -1))
                         Dim sidBytes As Byte() = CType(sid_key.GetValue("SID", Nothing), Byte())
                         ' On OS version 6 and later, a subkey without a binary SID value is
@@ -181,11 +183,15 @@ Partial Public Class Snoop
                                 ds.Profiles.AddProfilesRow(row)	'Add record to the Profiles dataset
                             End If
                         End If
-                        sid_key.Close()
+                        Finally
+                            sid_key.Close()
+                        End Try
                     Next sid
                     ' If the value is missing, "Default User" is used as the folder name.
                     DefaultUserProfile = profileList_key.GetValue("DefaultUserProfile", "Default User").ToString
+                    Finally
                     profileList_key.Close()          'Close open registry keys.
+                    End Try
                     ' The count goes to the PC row only if one exists.
                     If ds.PC.Count > 0 Then ds.PC(0).PC_NumUsers = userProfileCount
                     If ds.Profiles.Count > 0 Then
@@ -343,6 +349,7 @@ Partial Public Class Snoop
                                 row.ID_Registry = ID
                                 row.Registry_Key = Strings.Left("Error: Badly formatted key '" & regkey & "'", ds.Registry.Registry_KeyColumn.MaxLength)
                                 ds.Registry.AddRegistryRow(row)
+                                Continue For
                         End Select
                         Dim value As String = ""
                         Dim regkey2 As RegistryKey = RootKey.OpenSubKey(SubKey, False)
@@ -373,6 +380,7 @@ Partial Public Class Snoop
                                 regkey2.Close()
                             End If
                         End If
+                        If RemotePC <> "" AndAlso RootKey IsNot reg_hklm AndAlso RootKey IsNot reg_hkcr AndAlso RootKey IsNot reg_hku Then RootKey.Close()
                         If value <> "" Then
                             Dim row As BRAVONODataSet.RegistryRow
                             row = ds.Registry.NewRegistryRow
