@@ -1,6 +1,7 @@
 Imports System.Globalization
 Imports System.IO
 Imports System.Management
+Imports System.Text.RegularExpressions
 Imports System.Collections.Specialized
 Imports Microsoft.Win32
 
@@ -67,8 +68,8 @@ Partial Public Class Snoop
                         If IsNothing(ds.Software.FindByID_SoftwareSoftware(drSoftware.ID_Software, drSoftware.Software)) Then
                             ds.Software.AddSoftwareRow(drSoftware)
                         End If
-                        sSubKey.Close()
                     End If
+                    sSubKey.Close()
 
                 Next
                 regKey.Close()
@@ -111,8 +112,8 @@ Partial Public Class Snoop
                             If IsNothing(ds.Software.FindByID_SoftwareSoftware(drSoftware.ID_Software, drSoftware.Software)) Then
                                 ds.Software.AddSoftwareRow(drSoftware)
                             End If
-                            sSubKey.Close()
                         End If
+                        sSubKey.Close()
 
                     Next
 
@@ -280,7 +281,7 @@ Partial Public Class Snoop
                 ' This test runs after the KB test, so a name matching both patterns is stored
                 ' under the Q form.
                 If sFileVer Like "*Q######*" Then
-                    sKeyVal = sFileVer.Substring(sFileVer.IndexOf("Q"), 7)
+                    sKeyVal = Regex.Match(sFileVer, "Q[0-9]{6}").Value
                 End If
                 If sKeyVal <> "" Then
                     drQFE = ds.QFE.NewQFERow
