@@ -225,8 +225,8 @@ Partial Public Class Snoop
         ' This listing is outside any Try, so a failure here leaves GetVirus with the exception.
         For Each Filename As String In Directory.GetFiles(ConvUNC(RemotePC, SubDir), "*.log")
 
-            Dim fs As FileStream
-            Dim sr As StreamReader
+            Dim fs As FileStream = Nothing
+            Dim sr As StreamReader = Nothing
 
             Try
                 fs = New FileStream(Filename, FileMode.Open, FileAccess.Read)
@@ -237,7 +237,7 @@ Partial Public Class Snoop
 
                     ' Only records of type 5, or type 14 whose field 13 holds "err=" after its
                     ' first character, become rows.
-                    If UBound(line) >= 10 AndAlso (line(1) = "5" Or (line(1) = "14" And line(13).IndexOf("err=") > 0)) Then
+                    If UBound(line) >= 10 AndAlso (line(1) = "5" OrElse (line(1) = "14" AndAlso UBound(line) >= 13 AndAlso line(13).IndexOf("err=") > 0)) Then
                         ' The first 12 characters of field 0 are six two-digit hex bytes: years
                         ' since 1970, zero-based month, day, hour, minute and second.
                         Dim year As Integer = CInt("&H" & line(0).Substring(0, 2))
@@ -288,6 +288,9 @@ Partial Public Class Snoop
                 row.Virus_Name = Left("Error: " & ex.Message, ds.Virus.Virus_NameColumn.MaxLength)
                 ds.Virus.AddVirusRow(row)
                 ErrorLog(ex, MachineName, "Virus", Misc.ErrLogLevel.Errors)
+            Finally
+                If Not IsNothing(sr) Then sr.Close()
+                If Not IsNothing(fs) Then fs.Close()
             End Try
         Next
     End Sub
