@@ -82,7 +82,16 @@ Partial Public Class Snoop
             ProfileList = New Specialized.StringDictionary
             SystemPathVars = New Specialized.StringDictionary
 
-            GetInitialData()
+            Try
+                GetInitialData()
+            Catch
+                If RemotePC <> "" Then
+                    If Not IsNothing(reg_hklm) Then reg_hklm.Close()
+                    If Not IsNothing(reg_hkcr) Then reg_hkcr.Close()
+                    If Not IsNothing(reg_hku) Then reg_hku.Close()
+                End If
+                Throw
+            End Try
 
         End If
     End Sub
@@ -357,6 +366,7 @@ Partial Public Class Snoop
                     'get a list of users attached to the local machine, not win32_useraccount.
                     computer = New DirectoryEntry("WinNT://" & MachineName & ",Computer")
                     For Each de In computer.Children
+                        Try
                         If de.SchemaClassName = "User" Then
                             NewAccount = ds.Accounts.NewAccountsRow
                             NewAccount.ID_Account = ID
@@ -384,6 +394,9 @@ Partial Public Class Snoop
                             End If
                             ds.Accounts.AddAccountsRow(NewAccount)
                         End If
+                        Finally
+                            de.Dispose()
+                        End Try
                     Next
                 End If
             Catch ex As Exception
@@ -399,6 +412,8 @@ Partial Public Class Snoop
                 NewAccount.Account = Microsoft.VisualBasic.Left("Error: " & ex.Message, ds.Accounts.AccountColumn.MaxLength)
                 ds.Accounts.AddAccountsRow(NewAccount)
                 ErrorLog(ex, MachineName, "Account", ErrLogLevel.Errors)
+            Finally
+                If Not IsNothing(computer) Then computer.Dispose()
             End Try
         End If
     End Sub
