@@ -41,6 +41,7 @@ Public Class TextReport
         sb.AppendLine(about.lbAuthor.Text)
         sb.AppendLine("Email: " & about.llEmail.Text)
         sb.AppendLine("Home: " & about.llHome.Text)
+        about.Dispose()
         ' Now is local time. Concatenating it turns it into text with the current culture, so the
         ' date layout differs between machines.
         sb.AppendLine("Report Date: " & Now)
