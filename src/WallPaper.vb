@@ -92,6 +92,7 @@ Public Class WallPaper
                     nBlue = rgban(2)
                     Dim bkgBrush As Brush = New SolidBrush(Color.FromArgb(nRed, nGreen, nBlue))
                     gfx.FillRectangle(bkgBrush, 0, 0, screenWidth, screenHeight)
+                    bkgBrush.Dispose()
                     'Center
                 Case 0
                     Dim rgban() As String = sBackgroundColorRGB.Split(" ")
@@ -100,6 +101,7 @@ Public Class WallPaper
                     nBlue = rgban(2)
                     Dim bkgBrush As Brush = New SolidBrush(Color.FromArgb(nRed, nGreen, nBlue))
                     gfx.FillRectangle(bkgBrush, 0, 0, screenWidth, screenHeight)
+                    bkgBrush.Dispose()
                     ' With a 1920-wide screen and a 1024-wide image, x = 448. A larger image gives
                     ' a negative offset and is cropped on both sides.
                     gfx.DrawImage(bWallPaper, (screenWidth - bWallPaper.Width) \ 2, (screenHeight - bWallPaper.Height) \ 2, bWallPaper.Width, bWallPaper.Height)
@@ -127,6 +129,9 @@ Public Class WallPaper
             ' alpha. At width 1920 the text starts at x=1670.
             gfx.DrawString(strWallPaperText, font, shadow, screenWidth - X_Offset + 1, 6)
             gfx.DrawString(strWallPaperText, font, brush, screenWidth - X_Offset, 5)
+            font.Dispose()
+            shadow.Dispose()
+            brush.Dispose()
             gfx.Save()
             ' The same file is overwritten on every run.
             Dim sLocalFile As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\BRAVONO.bmp"
