@@ -33,7 +33,7 @@ Public Class Crypt
         Dim Memst As New MemoryStream
 
         If message = "" Then Return ""
-        Dim InputByteArray() As Byte = Encoding.ASCII.GetBytes(message)
+        Dim InputByteArray() As Byte = Encoding.UTF8.GetBytes(message)
 
         Try
             Dim crStream As New CryptoStream( _
@@ -71,7 +71,7 @@ Public Class Crypt
             crStream.FlushFinalBlock()
             Dim ByteResult As Byte() = Memst.ToArray
             Memst.Close() : crStream.Close()
-            Return Encoding.ASCII.GetString(ByteResult)
+            Return Encoding.UTF8.GetString(ByteResult)
         Catch crex As CryptographicException
             Return ""
         End Try
