@@ -51,6 +51,7 @@ Friend Class dt2mdb
         End If
 
         Dim rs As New ADODB.Recordset
+        Try
 
         '=================
         ' if tblName = "", set to datatable value (if any)
@@ -187,7 +188,7 @@ Friend Class dt2mdb
                     Case "System.SByte"
                         Dim c As New ADOX.Column
                         c.Name = dci.ColumnName
-                        c.Type = ADOX.DataTypeEnum.adUnsignedTinyInt
+                        c.Type = ADOX.DataTypeEnum.adSmallInt
                         tbl.Columns.Append(c, ADOX.DataTypeEnum.adVarWChar)
 
                         tbl.Columns(c.Name).Properties("Default").Value = 0
@@ -222,7 +223,7 @@ Friend Class dt2mdb
                     Case "System.UInt16"
                         Dim c As New ADOX.Column
                         c.Name = dci.ColumnName
-                        c.Type = ADOX.DataTypeEnum.adSmallInt
+                        c.Type = ADOX.DataTypeEnum.adInteger
                         tbl.Columns.Append(c, ADOX.DataTypeEnum.adVarWChar)
 
                         tbl.Columns(c.Name).Properties("Default").Value = 0
@@ -230,7 +231,7 @@ Friend Class dt2mdb
                     Case "System.UInt32"
                         Dim c As New ADOX.Column
                         c.Name = dci.ColumnName
-                        c.Type = ADOX.DataTypeEnum.adInteger
+                        c.Type = ADOX.DataTypeEnum.adDouble
                         tbl.Columns.Append(c, ADOX.DataTypeEnum.adVarWChar)
 
                         tbl.Columns(c.Name).Properties("Default").Value = 0
@@ -326,7 +327,7 @@ Friend Class dt2mdb
                     ' the numeric columns created above.
                     If Not (IsDBNull(dri(i))) Then
                         ' Matched on the enum name. Only these three field types are converted,
-                        ' and all others take the value as it is.
+                        ' and all others take the value as it is, save a TimeSpan, which becomes a date.
                         Select Case (rs.Fields(i).Type).ToString
                             Case "adSmallInt"
                                 Try
@@ -346,7 +347,11 @@ Friend Class dt2mdb
                                 ' characters into a 255 field keeps the first 255.
                                 rs.Fields(i).Value = Left(dri(i).ToString, rs.Fields(i).DefinedSize)
                             Case Else
-                                rs.Fields(i).Value = dri(i)
+                                If TypeOf dri(i) Is TimeSpan Then
+                                    rs.Fields(i).Value = DateTime.FromOADate(DirectCast(dri(i), TimeSpan).TotalDays)
+                                Else
+                                    rs.Fields(i).Value = dri(i)
+                                End If
                         End Select
                     End If
                 Next
@@ -357,6 +362,9 @@ Friend Class dt2mdb
             Catch ex As Exception
                 ' A failed row is dropped and the loop continues. If the failure closed the
                 ' recordset, it is reopened so later rows can still be added.
+                If rs.State <> 0 AndAlso rs.EditMode = ADODB.EditModeEnum.adEditAdd Then
+                    rs.CancelUpdate()
+                End If
                 If rs.State = 0 Then
                     rs.Open(tblName, conn, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic, -1)
                 End If
@@ -367,10 +375,13 @@ Friend Class dt2mdb
         '=================
         ' Let's kill the table connection
         '=================
-        conn.Close()
-        rs = Nothing
-        conn = Nothing
-        cat = Nothing
+        Finally
+            If rs.State <> 0 Then rs.Close()
+            If conn.State <> 0 Then conn.Close()
+            rs = Nothing
+            conn = Nothing
+            cat = Nothing
+        End Try
 
     End Sub
 

@@ -31,6 +31,11 @@ Namespace ADODB
         adLockOptimistic = 3
     End Enum
 
+    Public Enum EditModeEnum
+        adEditNone = 0
+        adEditAdd = 2
+    End Enum
+
     Public Class Connection
         Friend Db As SqliteConnection
 
@@ -74,6 +79,7 @@ Namespace ADODB
         Private table As String
         Private _fields As Fields
         Private _state As Integer
+        Private _editMode As EditModeEnum
 
         ' Declared SQL type of each ADO type (VARCHAR and NUMERIC take a size, see ADOX.Tables).
         Friend Shared ReadOnly TypeNames As New Dictionary(Of Integer, String) From {
@@ -85,6 +91,13 @@ Namespace ADODB
         Public ReadOnly Property State() As Integer
             Get
                 Return _state
+            End Get
+        End Property
+
+        ''' <summary>adEditAdd from AddNew until the row is inserted or the insert cancelled.</summary>
+        Public ReadOnly Property EditMode() As EditModeEnum
+            Get
+                Return _editMode
             End Get
         End Property
 
@@ -126,6 +139,16 @@ Namespace ADODB
             For Each f As Field In _fields
                 f.Value = Nothing
             Next
+            _editMode = EditModeEnum.adEditAdd
+        End Sub
+
+        Public Sub CancelUpdate()
+            AddNew()
+            _editMode = EditModeEnum.adEditNone
+        End Sub
+
+        Public Sub Close()
+            _state = 0
         End Sub
 
         ''' <summary>Inserts the new row: every field given a value.</summary>
@@ -142,6 +165,7 @@ Namespace ADODB
                 cmd.CommandText = "INSERT INTO " & ADOX.Tables.Quote(table) & If(names.Count = 0, " DEFAULT VALUES", " (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", marks) & ")")
                 cmd.ExecuteNonQuery()
             End Using
+            _editMode = EditModeEnum.adEditNone
         End Sub
     End Class
 
