@@ -331,7 +331,7 @@ Partial Public Class fmConfigure
     ''' provider name is stored either way.
     ''' </summary>
     Private Sub bnDbBuilder_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bnDbBuilder.Click
-        Dim DataConnectionDialog As New DataConnectionDialog()
+        Using DataConnectionDialog As New DataConnectionDialog()
         DataSource.AddStandardDataSources(DataConnectionDialog)
         If Microsoft.Data.ConnectionUI.DataConnectionDialog.Show(DataConnectionDialog) = Windows.Forms.DialogResult.OK Then
             ' SelectedDataProvider.Name is the text stored as DatabaseProvider.
@@ -346,6 +346,7 @@ Partial Public Class fmConfigure
             End If
             cfg.SetValue(ConfigXML.Section.Application, "ConnectionString", ConnectionString)
         End If
+        End Using
     End Sub
     Private Sub bnErrLogFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bnErrLogFile.Click
         ' SaveFileDialog1 is shared with bnPollFile_Click and keeps its last settings. Each
@@ -467,10 +468,8 @@ Partial Public Class fmConfigure
     End Sub
 
     ''' <summary>
-    ''' This handler only stores the flag. The stored ConnectionString stays in whatever form it was
-    ''' last written, and it is encrypted or written as plain text again only when bnDbBuilder saves
-    ''' a new one. Toggling this box alone leaves the string as it is, so the next load may read it
-    ''' with the other setting.
+    ''' This handler only stores the flag. cbEncrypt_Click has already written the ConnectionString
+    ''' from tbConnect again in the matching form, so the next load reads it with the same setting.
     ''' </summary>
     Private Sub cbEncrypt_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbEncrypt.Validating
         cfg.SetValue(ConfigXML.Section.Application, "EncryptConnectString", cbEncrypt.Checked.ToString)

@@ -36,6 +36,7 @@ Namespace Microsoft.Data.ConnectionUI
     End Class
 
     Public Class DataConnectionDialog
+        Implements IDisposable
         Friend ReadOnly Providers As New List(Of DataProvider)
         Private _provider As DataProvider
         Private _connectionString As String = ""
@@ -137,6 +138,11 @@ Namespace Microsoft.Data.ConnectionUI
             fm.Dispose()
             Return result
         End Function
+
+        ' Show disposes its own window, so only the offered providers are let go here.
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Providers.Clear()
+        End Sub
     End Class
 
 End Namespace
