@@ -88,6 +88,7 @@ Public Class fmMain
 
 
     Private Sub tsbDoit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiFileDoit.Click, tsbDoit.Click
+        If BackgroundWorker1.IsBusy Then Exit Sub
         ' Reinitialize the dataset
         If ds.SOS.Count > 0 Then
             TreeView1.Nodes.Clear()
@@ -1010,8 +1011,8 @@ Public Class fmMain
             Exit Sub
         End Try
 
-        ' Needs at least one SOS row from the file; this line runs outside the Try.
-        ds.SOS(0).RecordType = "Imported"
+        ' Marks the first SOS row when the file has one; this line runs outside the Try.
+        If ds.SOS.Count > 0 Then ds.SOS(0).RecordType = "Imported"
 
         ' Build the tree
         BuildTree()
@@ -1135,12 +1136,14 @@ Public Class fmMain
             Dim report As String = txt.PrepareReport(DoDetails)
             ' FileMode.Create truncates an existing file. The writer uses UTF-8 without a byte
             ' order mark.
-            Dim fs As New System.IO.FileStream(SaveFileDialog1.FileName, System.IO.FileMode.Create)
-            Dim sw As New System.IO.StreamWriter(fs)
-            sw.Write(report)
-            ' Closing the writer also closes fs.
-            sw.Close()
-            fs.Close()
+            Using fs As New System.IO.FileStream(SaveFileDialog1.FileName, System.IO.FileMode.Create)
+                Using sw As New System.IO.StreamWriter(fs)
+                    sw.Write(report)
+                    ' Closing the writer also closes fs.
+                    sw.Close()
+                End Using
+                fs.Close()
+            End Using
         Catch ex As Exception
             MsgBox("Could not save text report" & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Error")
             Exit Sub
@@ -1190,10 +1193,10 @@ Public Class fmMain
             ' rejects the whole name. An empty name passes the check.
             Dim goodchars As String = "!@#$%^&()-_{}.~"
 
-            RemotePC = tstbFViewOther.Text
+            Dim pcName As String = tstbFViewOther.Text
 
             'test the name for illegal characters
-            For Each Ch As Char In RemotePC.ToCharArray
+            For Each Ch As Char In pcName.ToCharArray
                 If Not Char.IsLetterOrDigit(Ch) And Not goodchars.Contains(Ch.ToString) Then
                     MsgBox("Invalid PC Name", MsgBoxStyle.Exclamation, "Error")
                     Exit Sub
@@ -1213,6 +1216,7 @@ Public Class fmMain
 
 
             ' The current data is replaced whole, and later handlers read the new set.
+            RemotePC = pcName
             ds = tmp
 
             BuildTree()
