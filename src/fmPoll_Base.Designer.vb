@@ -272,8 +272,8 @@ Partial Class fmPoll_Base
         '
         Me.cbPing.AutoSize = True
         Me.cbPing.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.cbPing.Checked = Global.BRAVONO.My.MySettings.Default.UsePingValidation
         Me.cbPing.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.cbPing.Checked = Global.BRAVONO.My.MySettings.Default.UsePingValidation
         Me.cbPing.Location = New System.Drawing.Point(13, 24)
         Me.cbPing.Name = "cbPing"
         Me.cbPing.Size = New System.Drawing.Size(122, 17)

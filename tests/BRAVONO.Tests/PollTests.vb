@@ -50,6 +50,12 @@ Public Class PollTests
         Assert.Matches("(?m) WS7$", log)
         Assert.Contains(" OLDPC1 Didn't answer a ping", log)
         Assert.Contains("Successfully scanned 1 out of 2 PCs", log)
+        ' the saved choice not to ping is the one the form shows
+        DatabaseTests.Settings("UsePingValidation") = False
+        Using f As New fmPoll_byList
+            Assert.False(Box(Of CheckBox)(f, "cbPing").Checked)
+        End Using
+        DatabaseTests.Settings.Reload()
     End Sub
 
     <Fact>
