@@ -11,6 +11,7 @@ Public Class fmPoll_Base
     Dim tw As System.IO.TextWriter
     Dim fs As System.IO.FileStream
     Dim PollLogLevel As PollLogLevels
+    Dim LogExisted As Boolean
     Private Enum PollLogLevels
         None = 0
         Summary = 1
@@ -51,7 +52,7 @@ Public Class fmPoll_Base
         System.Threading.ThreadPool.GetMaxThreads(maxThreads, portThreads)
         ' The pool-size choice is limited to the pool's current maximum, read above.
         nudPoolSize.Maximum = maxThreads
-        nudPoolSize.Minimum = 1
+        nudPoolSize.Minimum = Environment.ProcessorCount
 
         'Calculate what a reasonable value would be for the log file
         tbLogfile.Text = Environment.ExpandEnvironmentVariables(My.Settings.PollLogDirectory).TrimEnd("\"c) & "\BRAVONO_" & Now().ToString("yyyyMMdd") & ".txt"
@@ -59,6 +60,7 @@ Public Class fmPoll_Base
     Private Sub bnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnClose.Click
         BackgroundWorker1.CancelAsync()
         ' CancelAsync only sets CancellationPending. DoWork sees it before its next wait.
+        If BackgroundWorker1.IsBusy Then Exit Sub
         System.Threading.Thread.Sleep(500)
         Me.Close()
     End Sub
@@ -81,6 +83,7 @@ Public Class fmPoll_Base
             Try
                 ' Append keeps entries from earlier runs. The default name carries only the date,
                 ' so runs on the same day share a file.
+                LogExisted = IO.File.Exists(tbLogfile.Text)
                 fs = New System.IO.FileStream(tbLogfile.Text, IO.FileMode.Append)
                 ' Many pool threads write to this one log at once, so the writer is wrapped to
                 ' serialise its calls.
@@ -110,7 +113,7 @@ Public Class fmPoll_Base
                 ' deleted.
                 tw.Close()
                 fs.Close()
-                IO.File.Delete(tbLogfile.Text)
+                If Not LogExisted Then IO.File.Delete(tbLogfile.Text)
             End If
             Exit Sub
         End Try
@@ -122,7 +125,7 @@ Public Class fmPoll_Base
             If Not IsNothing(tw) Then
                 tw.Close()
                 fs.Close()
-                IO.File.Delete(tbLogfile.Text)
+                If Not LogExisted Then IO.File.Delete(tbLogfile.Text)
             End If
             Exit Sub
         End If
@@ -189,6 +192,9 @@ Public Class fmPoll_Base
             ' exits.
             If worker.CancellationPending = True Then
                 e.Cancel = True
+                System.Threading.ThreadPool.SetMaxThreads(maxThreads, portThreads)
+                sWatch.Stop()
+                OnFormThread(Sub() Timer1.Enabled = False)
                 If Not IsNothing(tw) Then
                     tw.Flush()
                     tw.WriteLine("Canceled: " & Now)
@@ -387,7 +393,7 @@ Public Class fmPoll_Base
 
             'Increment our success counter
             If Not IsNothing(tw) And PollLogLevel = PollLogLevels.Full Then tw.WriteLine(Now & " " & ComputerName)
-            SuccessCount = Interlocked.Increment(SuccessCount)
+            Interlocked.Increment(SuccessCount)
 
         Catch ex As ThreadAbortException
             If Not IsNothing(tw) And PollLogLevel >= PollLogLevels.Errors Then
@@ -411,7 +417,7 @@ Public Class fmPoll_Base
             ' An Exit Sub inside the Try still runs this block. Every PC counts once toward
             ' TotalCount and pbCompleted, including unpingable, failed and aborted ones; only the
             ' full path reaches SuccessCount.
-            TotalCount = Interlocked.Increment(TotalCount)
+            Interlocked.Increment(TotalCount)
             ' Runs after success, failure or abort, so every snooper created for a PC is disposed.
             If Not IsNothing(snooper) Then snooper.Dispose()
         End Try

@@ -9,10 +9,10 @@ Public Class PollTests
     ' Polls the names as a user does with Poll > by List and returns the poll log (Nothing when
     ' none was written). The run is over when a message box gives the totals, on the form's own
     ' thread like all that the poll threads do to the form (Mono's drawing breaks when a poll thread
-    ' draws); the box is closed as the user closes it.
-    Private Shared Function Poll(ByVal names As String, ByVal level As Integer, ByVal ping As Boolean) As String
+    ' draws); the box is closed as the user closes it. A later run of the same day appends to the log.
+    Private Shared Function Poll(ByVal names As String, ByVal level As Integer, ByVal ping As Boolean, Optional ByVal sameDay As Boolean = False) As String
         Dim log As String = Path.Combine(Path.GetTempPath, "BRAVONO_poll_test.txt")
-        File.Delete(log)
+        If Not sameDay Then File.Delete(log)
         Using f As New fmPoll_byList
             f.Show()
             Box(Of TextBox)(f, "tbList").Text = names
@@ -65,7 +65,10 @@ Public Class PollTests
         Assert.Contains("Successfully scanned 0 out of 1 PCs", summary)
         Assert.DoesNotContain("OLDPC1", summary)
         Assert.Matches("(?m)^OLDPC1 Initialize Error: ", Poll("OLDPC1", 2, False))
-        Assert.Matches("(?m)^\S.* OLDPC1 Initialize Error: ", Poll("OLDPC1", 3, False))
+        Dim earlier As String = Poll("OLDPC1", 3, False)
+        Assert.Matches("(?m)^\S.* OLDPC1 Initialize Error: ", earlier)
+        ' a later run that finds no PCs keeps the earlier runs' entries
+        Assert.StartsWith(earlier, Poll("", 3, False, True))
     End Sub
 
     <Fact>
