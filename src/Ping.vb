@@ -1,12 +1,12 @@
 Imports System.Net.NetworkInformation
 
 ''' <summary>
-''' Pings a PC. l returns the round trip in milliseconds, above 1000 when nothing answers.
+''' Pings a PC. RoundTrip returns the round trip in milliseconds, above 1000 when nothing answers.
 ''' </summary>
 Public Class Ping
-    Const TimeOut As Integer = 1000
+    Public Const TimeOut As Integer = 1000
 
-    Public Function l(ByVal Host As String) As Integer
+    Public Function RoundTrip(ByVal Host As String) As Integer
         'a new sender each call, so the poll threads can ping at the same time
         Try
             Using p As New System.Net.NetworkInformation.Ping

@@ -149,9 +149,9 @@ Public Class fmMain
             ' ping the Remote PC (if ping is specified, and you're not local)
             If My.Settings.UsePingValidation And RemotePC <> "" Then
                 Dim objPing As New Ping
-                ' Any result above 1000 ends the run before Snoop is created. Ping is only tried
+                ' Any result above Ping.TimeOut ends the run before Snoop is created. Ping is only tried
                 ' for a remote name with UsePingValidation on.
-                If objPing.l(RemotePC) > 1000 Then
+                If objPing.RoundTrip(RemotePC) > Ping.TimeOut Then
                     MsgBox(RemotePC & " Didn't answer a ping", MsgBoxStyle.Information, "Warning")
                     ' Leaving DoWork early still raises RunWorkerCompleted. That rebuilds the tree
                     ' from whatever names were reported and re-enables it.

@@ -294,8 +294,8 @@ Public Class fmPoll_Base
             'If we want to ping the polled computer, then do so... otherwise skip
             If PingValidation = True Then
                 Dim p As New Ping
-                ' Any value above 1000 from p.l is treated as no reply.
-                If p.l(ComputerName) > 1000 Then
+                ' Any value above Ping.TimeOut from p.RoundTrip is treated as no reply.
+                If p.RoundTrip(ComputerName) > Ping.TimeOut Then
                     'No ping response... give up
                     If Not IsNothing(tw) And PollLogLevel = PollLogLevels.Full Then
                         tw.WriteLine(Now & " " & ComputerName & " Didn't answer a ping")
