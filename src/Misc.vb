@@ -1001,19 +1001,19 @@ Public Class Misc
         Dim sb As New Text.StringBuilder
         If Not IsNothing(ip) AndAlso ip <> "" Then
             sb.Append(ip)
-            Dim foo() As String = Split(ip, ".")
-            If UBound(foo) = 3 Then
+            Dim parts() As String = Split(ip, ".")
+            If UBound(parts) = 3 Then
                 sb.Length = 0
                 For i As Integer = 0 To 3
-                    sb.AppendFormat("{0:000}", CInt(foo(i)))
+                    sb.AppendFormat("{0:000}", CInt(parts(i)))
                     If i <> 3 Then sb.Append(".")
                 Next
             End If
-            foo = Split(ip, ":")
-            If UBound(foo) = 7 Then
+            parts = Split(ip, ":")
+            If UBound(parts) = 7 Then
                 sb.Length = 0
                 For i As Integer = 0 To 7
-                    sb.Append(foo(i).PadLeft(4, "0"c))
+                    sb.Append(parts(i).PadLeft(4, "0"c))
                     If i <> 7 Then sb.Append(":")
                 Next
             End If
@@ -1127,12 +1127,12 @@ Public Class Misc
     Public Shared Sub GetQFE_NT(ByVal ds As BRAVONODataSet, ByVal reg As RegistryKey, ByVal KeyName As String)
 
         Dim Row As BRAVONODataSet.QFERow
-        Dim axe As RegistryKey = reg.OpenSubKey(KeyName, False)
-        If IsNothing(axe) Then Exit Sub
+        Dim baseKey As RegistryKey = reg.OpenSubKey(KeyName, False)
+        If IsNothing(baseKey) Then Exit Sub
         Dim a As RegistryKey
         Dim Key As String
-        For Each Key In axe.GetSubKeyNames
-            a = axe.OpenSubKey(Key, False)
+        For Each Key In baseKey.GetSubKeyNames
+            a = baseKey.OpenSubKey(Key, False)
             If Not IsNothing(a) Then
                 Dim QFE_Description As String = a.GetValue("Comments", "").ToString
                 If QFE_Description = "" Then
@@ -1149,14 +1149,14 @@ Public Class Misc
                 a.Close()
             End If
         Next
-        axe.Close()
+        baseKey.Close()
     End Sub
 
     Public Shared Sub GetQFE_Office(ByVal ds As BRAVONODataSet, ByVal reg As RegistryKey, ByVal KeyName As String, ByVal RegOptions As RegWow64Options)
         Dim ic As New Globalization.CultureInfo("en-US", True)
 
-        Dim axe As RegistryKey = reg.OpenSubKey(KeyName, False, RegOptions)
-        If IsNothing(axe) Then Exit Sub
+        Dim baseKey As RegistryKey = reg.OpenSubKey(KeyName, False, RegOptions)
+        If IsNothing(baseKey) Then Exit Sub
         Dim Parent As String
         Dim KeySub2 As String
         Dim KeySub As String
@@ -1170,9 +1170,9 @@ Public Class Misc
 
         ' Each subkey is a product. When it has InstallProperties, that key's DisplayName
         ' (possibly empty) replaces the subkey name as the category.
-        For Each KeySub In axe.GetSubKeyNames
+        For Each KeySub In baseKey.GetSubKeyNames
             Parent = KeySub
-            b = axe.OpenSubKey(KeySub, False, RegOptions)
+            b = baseKey.OpenSubKey(KeySub, False, RegOptions)
             If Not IsNothing(b) Then
                 c = b.OpenSubKey("InstallProperties", False, RegOptions)
                 If Not IsNothing(c) Then
@@ -1225,7 +1225,7 @@ Public Class Misc
             b.Close()
             End If
         Next
-        axe.Close()
+        baseKey.Close()
     End Sub
 
     Public Shared Sub GetQFE_Vista(ByVal ds As BRAVONODataSet, ByVal PackageDir As String)
