@@ -13,19 +13,19 @@ Partial Public Class Snoop
             drAutoUpdate.AutoUpdate_Enabled = False
             drAutoUpdate.AutoUpdate_UseSUS = False
             Dim regKey As RegistryKey
-            Dim dummy As Integer
+            Dim regValue As Integer
             regKey = reg_hklm.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate\AU", False)
             If Not IsNothing(regKey) Then
-                dummy = regKey.GetValue("NoAutoUpdate", 0)
+                regValue = regKey.GetValue("NoAutoUpdate", 0)
                 ' When the policy key exists but NoAutoUpdate is absent, the default of 0 counts
                 ' as enabled.
-                drAutoUpdate.AutoUpdate_Enabled = (dummy = 0)
-                dummy = regKey.GetValue("UseWUServer", 0)
-                drAutoUpdate.AutoUpdate_UseSUS = (dummy <> 0)
-                dummy = regKey.GetValue("AUOptions", 0)
+                drAutoUpdate.AutoUpdate_Enabled = (regValue = 0)
+                regValue = regKey.GetValue("UseWUServer", 0)
+                drAutoUpdate.AutoUpdate_UseSUS = (regValue <> 0)
+                regValue = regKey.GetValue("AUOptions", 0)
                 ' Choose is 1-based, so the stored value is shifted by one: 0 gives "Unknown" and
                 ' 4 gives "Auto Install".
-                drAutoUpdate.AutoUpdate_Options = If(Choose(dummy + 1, "Unknown", "Disabled", "Notify Only", "Download", "Auto Install"), "Unknown").ToString
+                drAutoUpdate.AutoUpdate_Options = If(Choose(regValue + 1, "Unknown", "Disabled", "Notify Only", "Download", "Auto Install"), "Unknown").ToString
                 regKey.Close()
             End If
             regKey = reg_hklm.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows\WindowsUpdate", False)
@@ -38,24 +38,24 @@ Partial Public Class Snoop
                 ' The non-policy AUOptions is read only when the policy did not already enable
                 ' updates. Any value above 1 ("Notify Only" and up) counts as enabled.
                 If Not drAutoUpdate.AutoUpdate_Enabled Then
-                    dummy = regKey.GetValue("AUOptions", 0)
-                    If dummy > 1 Then drAutoUpdate.AutoUpdate_Enabled = True
-                    drAutoUpdate.AutoUpdate_Options = Choose(dummy + 1, "Unknown", "Disabled", "Notify Only", "Download", "Auto Install")
+                    regValue = regKey.GetValue("AUOptions", 0)
+                    If regValue > 1 Then drAutoUpdate.AutoUpdate_Enabled = True
+                    drAutoUpdate.AutoUpdate_Options = Choose(regValue + 1, "Unknown", "Disabled", "Notify Only", "Download", "Auto Install")
                 End If
                 ' A missing AUState defaults to 9, which maps to "Error" and so triggers the log
                 ' scan below.
-                dummy = regKey.GetValue("AUState", 9)
-                drAutoUpdate.AutoUpdate_State = Choose(dummy + 1, "Initializing", "Wizard", "Detect Pending", "Download Pending", "Download in Progress", "Install Pending", "Install in Progress", "Disabled", "Reboot Pending", "Error")
-                Dim dummystr As String
-                dummystr = regKey.GetValue("LastWaitTimeout", "").ToString
+                regValue = regKey.GetValue("AUState", 9)
+                drAutoUpdate.AutoUpdate_State = Choose(regValue + 1, "Initializing", "Wizard", "Detect Pending", "Download Pending", "Download in Progress", "Install Pending", "Install in Progress", "Disabled", "Reboot Pending", "Error")
+                Dim dateText As String
+                dateText = regKey.GetValue("LastWaitTimeout", "").ToString
                 ' LastWaitTimeout takes precedence. NextDetectionTime is used only when the first
                 ' value is not a readable date.
-                If IsDate(dummystr) Then
-                    drAutoUpdate.AutoUpdate_NextRun = Date.Parse(dummystr, culture)
+                If IsDate(dateText) Then
+                    drAutoUpdate.AutoUpdate_NextRun = Date.Parse(dateText, culture)
                 Else
-                    dummystr = regKey.GetValue("NextDetectionTime", "").ToString
-                    If IsDate(dummystr) Then
-                        drAutoUpdate.AutoUpdate_NextRun = Date.Parse(dummystr, culture)
+                    dateText = regKey.GetValue("NextDetectionTime", "").ToString
+                    If IsDate(dateText) Then
+                        drAutoUpdate.AutoUpdate_NextRun = Date.Parse(dateText, culture)
                     End If
                 End If
                 regKey.Close()
