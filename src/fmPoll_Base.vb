@@ -46,7 +46,7 @@ Public Class fmPoll_Base
         InitializeComponent()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fmPoll_Base_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If OnMono Then Me.ResumeLayout(False)
         'Limit the pool size to the maximum number of concurrent threads
         System.Threading.ThreadPool.GetMaxThreads(maxThreads, portThreads)
@@ -64,7 +64,7 @@ Public Class fmPoll_Base
         System.Threading.Thread.Sleep(500)
         Me.Close()
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnStart.Click
+    Private Sub bnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnStart.Click
 
         'Initialize variables
         pbStarted.Value = 0
