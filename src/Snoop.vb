@@ -330,7 +330,7 @@ Partial Public Class Snoop
         Dim net As ManagementObject
         Dim computer As DirectoryEntry
         Dim userprop As Integer
-        Dim SidBtyString As String
+        Dim SidString As String
 
         If DomainRole < 4 And IsWin32 Then 'DomainRole = 4 and 5 are Win2k domain controllers. You can't view local users on domain controllers.
             ' DomainRole 0 and 2 are standalone workstation and server. 1 and 3 are domain members
@@ -389,8 +389,8 @@ Partial Public Class Snoop
                             NewAccount.Account_PwdExpires = Not ((userprop And &H10000) <> 0)
                             'get scid 500 for global security - to be used in checking files
                             If Not IsNothing(de.Properties("objectSID")) Then
-                                SidBtyString = SIDtoString(CType(de.Properties("objectSID").Value, Byte()))
-                                If SidBtyString.EndsWith("-500") Then SID = SidBtyString.Substring(0, SidBtyString.Length - 4)
+                                SidString = SIDtoString(CType(de.Properties("objectSID").Value, Byte()))
+                                If SidString.EndsWith("-500") Then SID = SidString.Substring(0, SidString.Length - 4)
                             End If
                             ds.Accounts.AddAccountsRow(NewAccount)
                         End If
