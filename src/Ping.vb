@@ -1,7 +1,7 @@
 Imports System.Net.NetworkInformation
 
 ''' <summary>
-''' Pings a PC. RoundTrip returns the round trip in milliseconds, above 1000 when nothing answers.
+''' Pings a PC. RoundTrip returns the round trip in milliseconds, above TimeOut when nothing answers.
 ''' </summary>
 Public Class Ping
     Public Const TimeOut As Integer = 1000
