@@ -159,24 +159,24 @@ Class GetNetList
 
         Filter = Filter.ToUpper()
         Using results As SearchResultCollection = Srch.FindAll
-        For Each res In results
-            pcde = res.GetDirectoryEntry()
-            PCName = pcde.Properties("CN").Value.ToString
-            If Filter = "" OrElse Filter = PCName.ToUpper Or PCName.ToUpper Like Filter Then
-                If Svr_Only Then
-                    ' The operating system attribute may be absent, and such computers are left
-                    ' out of a server-only list.
-                    If pcde.Properties("operatingSystem").Count > 0 Then
-                        OS_Name = pcde.Properties("operatingSystem").Value.ToString
-                        If OS_Name Like "*Server*" Then
-                            sc_return.Add(PCName)
+            For Each res In results
+                pcde = res.GetDirectoryEntry()
+                PCName = pcde.Properties("CN").Value.ToString
+                If Filter = "" OrElse Filter = PCName.ToUpper Or PCName.ToUpper Like Filter Then
+                    If Svr_Only Then
+                        ' The operating system attribute may be absent, and such computers are left
+                        ' out of a server-only list.
+                        If pcde.Properties("operatingSystem").Count > 0 Then
+                            OS_Name = pcde.Properties("operatingSystem").Value.ToString
+                            If OS_Name Like "*Server*" Then
+                                sc_return.Add(PCName)
+                            End If
                         End If
+                    Else
+                        sc_return.Add(PCName)
                     End If
-                Else
-                    sc_return.Add(PCName)
                 End If
-            End If
-        Next
+            Next
         End Using
         Srch.Dispose()
         ouDE.Dispose()
@@ -236,46 +236,46 @@ Class GetNetList
         lpBuffer = Runtime.InteropServices.Marshal.AllocHGlobal(BufferSize)
         Try
 
-        '*** Keep calling EnumResource until result = No_More_Items
-        Do
-            ' -1 asks for as many entries as fit in the buffer.
-            cEntries = -1
-            result = WNetEnumResource(hEnum, cEntries, lpBuffer, BufferSize)
+            '*** Keep calling EnumResource until result = No_More_Items
+            Do
+                ' -1 asks for as many entries as fit in the buffer.
+                cEntries = -1
+                result = WNetEnumResource(hEnum, cEntries, lpBuffer, BufferSize)
 
-            ' Any other error ends the loop and keeps what was collected so far.
-            If (result <> 0) And (result <> ERROR_NO_MORE_ITEMS) Then
-                Exit Do
-            End If
-
-            For i = 0 To cEntries - 1
-                'Loop through the Buffer and store the contents in the structure Info
-                'Allocate a position within the buffer and copy the structure 
-                current_nr = New IntPtr(lpBuffer.ToInt64 +
-                                    Runtime.InteropServices.Marshal.SizeOf(new_nr) * i)
-
-                ' The strings are copied out now because the next call overwrites the buffer.
-                new_nr = CType(Runtime.InteropServices.Marshal.PtrToStructure(current_nr, _
-                                                   GetType(NETRESOURCE)), NETRESOURCE)
-
-
-                If iDept = LevelLimit Then
-                    ' "\\PC01" is stored as "PC01".
-                    sc.Add(new_nr.lpRemoteName.Replace("\\", ""))
+                ' Any other error ends the loop and keeps what was collected so far.
+                If (result <> 0) And (result <> ERROR_NO_MORE_ITEMS) Then
+                    Exit Do
                 End If
-                If iDept < LevelLimit Then
-                    iDept = iDept + 1
-                    GetEnumNet(new_nr, LevelLimit, StartingDomain, sc)
-                    iDept = iDept - 1
-                End If
-            Next
 
-        Loop While (result <> ERROR_NO_MORE_ITEMS)
+                For i = 0 To cEntries - 1
+                    'Loop through the Buffer and store the contents in the structure Info
+                    'Allocate a position within the buffer and copy the structure 
+                    current_nr = New IntPtr(lpBuffer.ToInt64 +
+                                        Runtime.InteropServices.Marshal.SizeOf(new_nr) * i)
+
+                    ' The strings are copied out now because the next call overwrites the buffer.
+                    new_nr = CType(Runtime.InteropServices.Marshal.PtrToStructure(current_nr, _
+                                                       GetType(NETRESOURCE)), NETRESOURCE)
+
+
+                    If iDept = LevelLimit Then
+                        ' "\\PC01" is stored as "PC01".
+                        sc.Add(new_nr.lpRemoteName.Replace("\\", ""))
+                    End If
+                    If iDept < LevelLimit Then
+                        iDept = iDept + 1
+                        GetEnumNet(new_nr, LevelLimit, StartingDomain, sc)
+                        iDept = iDept - 1
+                    End If
+                Next
+
+            Loop While (result <> ERROR_NO_MORE_ITEMS)
 
         Finally
-        'Free the Allocated memory
-        Runtime.InteropServices.Marshal.FreeHGlobal(lpBuffer)
-        ' The handle is closed after the last batch has been read or when a nested level fails.
-        WNetCloseEnum(hEnum)
+            'Free the Allocated memory
+            Runtime.InteropServices.Marshal.FreeHGlobal(lpBuffer)
+            ' The handle is closed after the last batch has been read or when a nested level fails.
+            WNetCloseEnum(hEnum)
         End Try
 
     End Sub

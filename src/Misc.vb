@@ -1179,50 +1179,50 @@ Public Class Misc
                     Parent = c.GetValue("DisplayName", "").ToString
                     c.Close()
                 End If
-            a = b.OpenSubKey("Patches", False, RegOptions)
-            If Not IsNothing(a) Then
-                For Each KeySub2 In a.GetSubKeyNames
-                    c = a.OpenSubKey(KeySub2, False, RegOptions)
-                    If Not IsNothing(c) Then
-                        QFE_Description = c.GetValue("DisplayName", "").ToString
-                        If QFE_Description = "" Then
-                            QFE_Description = KeySub
-                        End If
-                        QFE = ""
-                        ' Only patches whose display name holds "(KB" or "(Q", then exactly six
-                        ' digits and ")", get a row. The number starts one past "(": "(KB123456)"
-                        ' gives "KB123456" (8 chars) and "(Q123456)" gives "Q123456" (7). The Q
-                        ' test runs second, so it wins when both appear.
-                        If QFE_Description Like "*(KB######)*" Then
-                            QFE = QFE_Description.Substring(QFE_Description.IndexOf("(KB") + 1, 8)
-                        End If
-                        If QFE_Description Like "*(Q######)*" Then
-                            QFE = QFE_Description.Substring(QFE_Description.IndexOf("(Q") + 1, 7)
-                        End If
-                        If QFE <> "" Then
-                            Row = ds.QFE.NewQFERow
-                            Row.ID_QFE = ds.SOS(0).ID
-                            Row.QFE = Left(QFE, ds.QFE.QFEColumn.MaxLength)
-                            Row.QFE_Description = Left(QFE_Description, ds.QFE.QFE_DescriptionColumn.MaxLength)
-                            sdateT = c.GetValue("Installed", "").ToString
-                            ' Installed is read as yyyymmdd. "20080115" becomes "01/15/2008",
-                            ' which is parsed with en-US month-first rules. Any other length
-                            ' leaves the date unset.
-                            If sdateT.Length = 8 Then
-                                sdateT = sdateT.Substring(4, 2) & "/" & sdateT.Substring(6, 2) & "/" & sdateT.Substring(0, 4)
-                                If IsDate(sdateT) Then Row.QFE_InstallDate = Date.Parse(sdateT, ic)
+                a = b.OpenSubKey("Patches", False, RegOptions)
+                If Not IsNothing(a) Then
+                    For Each KeySub2 In a.GetSubKeyNames
+                        c = a.OpenSubKey(KeySub2, False, RegOptions)
+                        If Not IsNothing(c) Then
+                            QFE_Description = c.GetValue("DisplayName", "").ToString
+                            If QFE_Description = "" Then
+                                QFE_Description = KeySub
                             End If
-                            Row.QFE_Category = Left(Parent, ds.QFE.QFE_CategoryColumn.MaxLength)
-                            If IsNothing(ds.QFE.FindByID_QFEQFE(Row.ID_QFE, Row.QFE)) Then
-                                ds.QFE.AddQFERow(Row)
+                            QFE = ""
+                            ' Only patches whose display name holds "(KB" or "(Q", then exactly six
+                            ' digits and ")", get a row. The number starts one past "(": "(KB123456)"
+                            ' gives "KB123456" (8 chars) and "(Q123456)" gives "Q123456" (7). The Q
+                            ' test runs second, so it wins when both appear.
+                            If QFE_Description Like "*(KB######)*" Then
+                                QFE = QFE_Description.Substring(QFE_Description.IndexOf("(KB") + 1, 8)
                             End If
+                            If QFE_Description Like "*(Q######)*" Then
+                                QFE = QFE_Description.Substring(QFE_Description.IndexOf("(Q") + 1, 7)
+                            End If
+                            If QFE <> "" Then
+                                Row = ds.QFE.NewQFERow
+                                Row.ID_QFE = ds.SOS(0).ID
+                                Row.QFE = Left(QFE, ds.QFE.QFEColumn.MaxLength)
+                                Row.QFE_Description = Left(QFE_Description, ds.QFE.QFE_DescriptionColumn.MaxLength)
+                                sdateT = c.GetValue("Installed", "").ToString
+                                ' Installed is read as yyyymmdd. "20080115" becomes "01/15/2008",
+                                ' which is parsed with en-US month-first rules. Any other length
+                                ' leaves the date unset.
+                                If sdateT.Length = 8 Then
+                                    sdateT = sdateT.Substring(4, 2) & "/" & sdateT.Substring(6, 2) & "/" & sdateT.Substring(0, 4)
+                                    If IsDate(sdateT) Then Row.QFE_InstallDate = Date.Parse(sdateT, ic)
+                                End If
+                                Row.QFE_Category = Left(Parent, ds.QFE.QFE_CategoryColumn.MaxLength)
+                                If IsNothing(ds.QFE.FindByID_QFEQFE(Row.ID_QFE, Row.QFE)) Then
+                                    ds.QFE.AddQFERow(Row)
+                                End If
+                            End If
+                            c.Close()
                         End If
-                        c.Close()
-                    End If
-                Next
-                a.Close()
-            End If
-            b.Close()
+                    Next
+                    a.Close()
+                End If
+                b.Close()
             End If
         Next
         baseKey.Close()
@@ -1313,40 +1313,40 @@ Public Class Misc
         If Not OpenProcessToken(tkhprocess, TOKEN_ADJUST_PRIVILEGES Or TOKEN_QUERY, tkhtoken) Then Return False
         Try
 
-        'Get LUID for restore privilege
-        fdwrestore = 0
-        If Not LookupPrivilegeValue(Nothing, SE_RESTORE_NAME, fdwrestore) Then Return False
+            'Get LUID for restore privilege
+            fdwrestore = 0
+            If Not LookupPrivilegeValue(Nothing, SE_RESTORE_NAME, fdwrestore) Then Return False
 
-        'Get LUID for backup privilege
-        fdwbackup = 0
-        If Not LookupPrivilegeValue(Nothing, SE_BACKUP_NAME, fdwbackup) Then Return False
+            'Get LUID for backup privilege
+            fdwbackup = 0
+            If Not LookupPrivilegeValue(Nothing, SE_BACKUP_NAME, fdwbackup) Then Return False
 
-        'Get LUID for security privilege
-        fdwsecurity = 0
-        If Not LookupPrivilegeValue(Nothing, SE_SECURITY_NAME, fdwsecurity) Then Return False
+            'Get LUID for security privilege
+            fdwsecurity = 0
+            If Not LookupPrivilegeValue(Nothing, SE_SECURITY_NAME, fdwsecurity) Then Return False
 
-        ' PrivilegeCount must match the three filled entries of TOKEN_PRIVILEGES. Adding a
-        ' privilege means adding a PrivilegeN field as well.
-        tp.PrivilegeCount = 3
-        'restore privilege 
-        tp.Privilege1.Luid = fdwrestore
-        tp.Privilege1.Attributes = SE_PRIVILEGE_ENABLED
-        'backup privilege 
-        tp.Privilege2.Luid = fdwbackup
-        tp.Privilege2.Attributes = SE_PRIVILEGE_ENABLED
-        'security privilege 
+            ' PrivilegeCount must match the three filled entries of TOKEN_PRIVILEGES. Adding a
+            ' privilege means adding a PrivilegeN field as well.
+            tp.PrivilegeCount = 3
+            'restore privilege 
+            tp.Privilege1.Luid = fdwrestore
+            tp.Privilege1.Attributes = SE_PRIVILEGE_ENABLED
+            'backup privilege 
+            tp.Privilege2.Luid = fdwbackup
+            tp.Privilege2.Attributes = SE_PRIVILEGE_ENABLED
+            'security privilege 
 
-        tp.Privilege3.Luid = fdwsecurity
-        tp.Privilege3.Attributes = SE_PRIVILEGE_ENABLED
+            tp.Privilege3.Luid = fdwsecurity
+            tp.Privilege3.Attributes = SE_PRIVILEGE_ENABLED
 
-        'enable the privileges
+            'enable the privileges
 
-        rv = 0
-        ' A BufferLength of 0 with a null PreviousState asks for no copy of the old state, so rv
-        ' is never filled.
-        If Not AdjustTokenPrivileges(tkhtoken, False, tp, 0, IntPtr.Zero, rv) Then Return False
+            rv = 0
+            ' A BufferLength of 0 with a null PreviousState asks for no copy of the old state, so rv
+            ' is never filled.
+            If Not AdjustTokenPrivileges(tkhtoken, False, tp, 0, IntPtr.Zero, rv) Then Return False
 
-        Return True
+            Return True
         Finally
             CloseHandle(tkhtoken)
         End Try

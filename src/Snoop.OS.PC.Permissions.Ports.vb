@@ -239,18 +239,18 @@ Partial Public Class Snoop
                 If rowPC.IsPC_ADPathNull Then
                     Try
                         Using rootEntry As New DirectoryEntry("LDAP://" & Domain)
-                        Dim compSearcher As DirectorySearcher
-                        Dim compSearchResult As SearchResult = Nothing
-                        ' The search matches the computer object's cn against MachineName. A
-                        ' COMException leaves PC_ADPath null.
-                        compSearcher = New DirectorySearcher(rootEntry, "(&(objectclass=computer)(cn=" & MachineName & "))")
-                        Using compSearcher
-                        compSearchResult = compSearcher.FindOne
+                            Dim compSearcher As DirectorySearcher
+                            Dim compSearchResult As SearchResult = Nothing
+                            ' The search matches the computer object's cn against MachineName. A
+                            ' COMException leaves PC_ADPath null.
+                            compSearcher = New DirectorySearcher(rootEntry, "(&(objectclass=computer)(cn=" & MachineName & "))")
+                            Using compSearcher
+                                compSearchResult = compSearcher.FindOne
 
-                        If Not IsNothing(compSearchResult) Then
-                            rowPC.PC_ADPath = Left(compSearchResult.Properties("distinguishedName")(0).ToString, ds.PC.PC_ADPathColumn.MaxLength)
-                        End If
-                        End Using
+                                If Not IsNothing(compSearchResult) Then
+                                    rowPC.PC_ADPath = Left(compSearchResult.Properties("distinguishedName")(0).ToString, ds.PC.PC_ADPathColumn.MaxLength)
+                                End If
+                            End Using
                         End Using
                     Catch ex As System.Runtime.InteropServices.COMException
                     End Try

@@ -115,82 +115,82 @@ Partial Public Class Snoop
                 If Not IsNothing(profileList_key) Then
                     Dim userProfileCount As Integer = 0			'Start a counter for Number of users
                     Try
-                    For Each sid In profileList_key.GetSubKeyNames				'Look at all subkeys
-                        Dim Flags As Integer				'"Flags" value indicates what the UP is
-                        Dim sid_key As RegistryKey = profileList_key.OpenSubKey(sid, False)	'Open subkey
-                        Try
-                        Flags = CInt(sid_key.GetValue("Flags", -1))
-                        Dim sidBytes As Byte() = CType(sid_key.GetValue("SID", Nothing), Byte())
-                        ' On OS version 6 and later, a subkey without a binary SID value is
-                        ' treated like a non-user profile (Flags -1).
-                        If OSVer >= 6 And IsNothing(sidBytes) Then Flags = -1
-                        ' A missing Flags value reads as -1 and is skipped, except on NT 4, where
-                        ' every subkey counts. The count includes profiles whose folder no longer
-                        ' exists.
-                        If (Flags = 0) Or (OSVer = 4) Then 'If "Flags" is zero or if NT, it's a real user
-                            userProfileCount += 1				'Increment the number of user profiles
-                            Dim Profile_Path As String = sid_key.GetValue("ProfileImagePath", "", RegistryValueOptions.DoNotExpandEnvironmentNames).ToString		'Get location of UP
-                            sidUserFullPath = Misc.ExpandEnv(RemotePC, Profile_Path, SystemPathVars)
-                            If Directory.Exists(Misc.ConvUNC(RemotePC, sidUserFullPath)) Then
-                                Dim dt As LongDate
-                                dt.date_hi = CInt(sid_key.GetValue("ProfileLoadTimeHigh", 0))	'Get time of UP
-                                dt.date_lo = CInt(sid_key.GetValue("ProfileLoadTimeLow", 0))	'Get time of UP
-                                Dim profileName As String = Path.GetFileName(sidUserFullPath)			'Get userid off of the user's directory
-                                ' When two subkeys resolve to the same folder name, the later one
-                                ' replaces the earlier row.
-                                Dim row As BRAVONODataSet.ProfilesRow = ds.Profiles.FindByID_ProfileProfile(ID, Strings.Left(profileName, ds.Profiles.ProfileColumn.MaxLength))
-                                If Not IsNothing(row) Then ds.Profiles.RemoveProfilesRow(row)
-                                Dim ProfileOwner As String
-                                If Not IsNothing(sidBytes) Then
-                                    ProfileOwner = Misc.SidToName(RemotePC, sidBytes)	'Convert sid to users' name
-                                Else
-                                    ProfileOwner = Misc.SidToName(RemotePC, sid)	'Convert sid to users' name
+                        For Each sid In profileList_key.GetSubKeyNames				'Look at all subkeys
+                            Dim Flags As Integer				'"Flags" value indicates what the UP is
+                            Dim sid_key As RegistryKey = profileList_key.OpenSubKey(sid, False)	'Open subkey
+                            Try
+                                Flags = CInt(sid_key.GetValue("Flags", -1))
+                                Dim sidBytes As Byte() = CType(sid_key.GetValue("SID", Nothing), Byte())
+                                ' On OS version 6 and later, a subkey without a binary SID value is
+                                ' treated like a non-user profile (Flags -1).
+                                If OSVer >= 6 And IsNothing(sidBytes) Then Flags = -1
+                                ' A missing Flags value reads as -1 and is skipped, except on NT 4, where
+                                ' every subkey counts. The count includes profiles whose folder no longer
+                                ' exists.
+                                If (Flags = 0) Or (OSVer = 4) Then 'If "Flags" is zero or if NT, it's a real user
+                                    userProfileCount += 1				'Increment the number of user profiles
+                                    Dim Profile_Path As String = sid_key.GetValue("ProfileImagePath", "", RegistryValueOptions.DoNotExpandEnvironmentNames).ToString		'Get location of UP
+                                    sidUserFullPath = Misc.ExpandEnv(RemotePC, Profile_Path, SystemPathVars)
+                                    If Directory.Exists(Misc.ConvUNC(RemotePC, sidUserFullPath)) Then
+                                        Dim dt As LongDate
+                                        dt.date_hi = CInt(sid_key.GetValue("ProfileLoadTimeHigh", 0))	'Get time of UP
+                                        dt.date_lo = CInt(sid_key.GetValue("ProfileLoadTimeLow", 0))	'Get time of UP
+                                        Dim profileName As String = Path.GetFileName(sidUserFullPath)			'Get userid off of the user's directory
+                                        ' When two subkeys resolve to the same folder name, the later one
+                                        ' replaces the earlier row.
+                                        Dim row As BRAVONODataSet.ProfilesRow = ds.Profiles.FindByID_ProfileProfile(ID, Strings.Left(profileName, ds.Profiles.ProfileColumn.MaxLength))
+                                        If Not IsNothing(row) Then ds.Profiles.RemoveProfilesRow(row)
+                                        Dim ProfileOwner As String
+                                        If Not IsNothing(sidBytes) Then
+                                            ProfileOwner = Misc.SidToName(RemotePC, sidBytes)	'Convert sid to users' name
+                                        Else
+                                            ProfileOwner = Misc.SidToName(RemotePC, sid)	'Convert sid to users' name
+                                        End If
+                                        ' Hives are mounted only when running as admin and the SID is not
+                                        ' already loaded under HKU. The "*" prefix marks a hive mounted
+                                        ' here. A duplicate key makes Add throw, and that is swallowed
+                                        ' along with mount failures.
+                                        If isAdmin AndAlso Array.IndexOf(mountedSubKeys, sid) < 0 Then
+                                            Try
+                                                Misc.MountHive(RemotePC, sid, sidUserFullPath & "\NTUSER.DAT")	'Get remote registry
+                                                ProfileList.Add(profileName, "*" & sid)
+                                            Catch ex As Exception
+                                                ' we can ignore this exception
+                                            End Try
+                                        End If
+                                        If Not ProfileList.ContainsKey(profileName) Then ProfileList.Add(profileName, sid)
+                                        row = ds.Profiles.NewProfilesRow
+                                        row.ID_Profile = ID
+                                        row.Profile = Strings.Left(profileName, ds.Profiles.ProfileColumn.MaxLength)
+                                        row.Profile_Path = Strings.Left(sidUserFullPath, ds.Profiles.Profile_PathColumn.MaxLength)
+                                        If ProfileOwner <> "" Then row.Profile_Owner = Strings.Left(ProfileOwner, ds.Profiles.Profile_OwnerColumn.MaxLength)
+                                        ' On NT 4 or without admin rights, admin status comes from the
+                                        ' Admins table, which must already be filled for this ID.
+                                        If OSVer = 4 Or Not (isAdmin) Then
+                                            row.Profile_IsAdmin = False
+                                            If Not IsNothing(ds.Admins.FindByID_AdminAdmin_UserID(ID, ProfileOwner)) Then row.Profile_IsAdmin = True
+                                        Else
+                                            row.Profile_IsAdmin = Misc.IsRemoteAdmin(MachineName, reg_hku, ProfileOwner)
+                                        End If
+                                        ' A zero load time means none was recorded. In that case the
+                                        ' NTUSER.DAT last-write time stands in, and if the file is absent
+                                        ' the column stays null.
+                                        If dt.Long64 > 0 Then
+                                            row.Profile_LastLoad = DateTime.FromFileTime(dt.Long64)
+                                        ElseIf File.Exists(Misc.ConvUNC(RemotePC, sidUserFullPath & "\NTUSER.DAT")) Then
+                                            row.Profile_LastLoad = File.GetLastWriteTime(Misc.ConvUNC(RemotePC, sidUserFullPath & "\NTUSER.DAT"))
+                                        End If
+                                        ds.Profiles.AddProfilesRow(row)	'Add record to the Profiles dataset
+                                    End If
                                 End If
-                                ' Hives are mounted only when running as admin and the SID is not
-                                ' already loaded under HKU. The "*" prefix marks a hive mounted
-                                ' here. A duplicate key makes Add throw, and that is swallowed
-                                ' along with mount failures.
-                                If isAdmin AndAlso Array.IndexOf(mountedSubKeys, sid) < 0 Then
-                                    Try
-                                        Misc.MountHive(RemotePC, sid, sidUserFullPath & "\NTUSER.DAT")	'Get remote registry
-                                        ProfileList.Add(profileName, "*" & sid)
-                                    Catch ex As Exception
-                                        ' we can ignore this exception
-                                    End Try
-                                End If
-                                If Not ProfileList.ContainsKey(profileName) Then ProfileList.Add(profileName, sid)
-                                row = ds.Profiles.NewProfilesRow
-                                row.ID_Profile = ID
-                                row.Profile = Strings.Left(profileName, ds.Profiles.ProfileColumn.MaxLength)
-                                row.Profile_Path = Strings.Left(sidUserFullPath, ds.Profiles.Profile_PathColumn.MaxLength)
-                                If ProfileOwner <> "" Then row.Profile_Owner = Strings.Left(ProfileOwner, ds.Profiles.Profile_OwnerColumn.MaxLength)
-                                ' On NT 4 or without admin rights, admin status comes from the
-                                ' Admins table, which must already be filled for this ID.
-                                If OSVer = 4 Or Not (isAdmin) Then
-                                    row.Profile_IsAdmin = False
-                                    If Not IsNothing(ds.Admins.FindByID_AdminAdmin_UserID(ID, ProfileOwner)) Then row.Profile_IsAdmin = True
-                                Else
-                                    row.Profile_IsAdmin = Misc.IsRemoteAdmin(MachineName, reg_hku, ProfileOwner)
-                                End If
-                                ' A zero load time means none was recorded. In that case the
-                                ' NTUSER.DAT last-write time stands in, and if the file is absent
-                                ' the column stays null.
-                                If dt.Long64 > 0 Then
-                                    row.Profile_LastLoad = DateTime.FromFileTime(dt.Long64)
-                                ElseIf File.Exists(Misc.ConvUNC(RemotePC, sidUserFullPath & "\NTUSER.DAT")) Then
-                                    row.Profile_LastLoad = File.GetLastWriteTime(Misc.ConvUNC(RemotePC, sidUserFullPath & "\NTUSER.DAT"))
-                                End If
-                                ds.Profiles.AddProfilesRow(row)	'Add record to the Profiles dataset
-                            End If
-                        End If
-                        Finally
-                            sid_key.Close()
-                        End Try
-                    Next sid
-                    ' If the value is missing, "Default User" is used as the folder name.
-                    DefaultUserProfile = profileList_key.GetValue("DefaultUserProfile", "Default User").ToString
+                            Finally
+                                sid_key.Close()
+                            End Try
+                        Next sid
+                        ' If the value is missing, "Default User" is used as the folder name.
+                        DefaultUserProfile = profileList_key.GetValue("DefaultUserProfile", "Default User").ToString
                     Finally
-                    profileList_key.Close()          'Close open registry keys.
+                        profileList_key.Close()          'Close open registry keys.
                     End Try
                     ' The count goes to the PC row only if one exists.
                     If ds.PC.Count > 0 Then ds.PC(0).PC_NumUsers = userProfileCount

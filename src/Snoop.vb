@@ -367,33 +367,33 @@ Partial Public Class Snoop
                     computer = New DirectoryEntry("WinNT://" & MachineName & ",Computer")
                     For Each de In computer.Children
                         Try
-                        If de.SchemaClassName = "User" Then
-                            NewAccount = ds.Accounts.NewAccountsRow
-                            NewAccount.ID_Account = ID
-                            NewAccount.Account = Microsoft.VisualBasic.Left(de.Name, ds.Accounts.AccountColumn.MaxLength)
-                            'Fullname is sometimes zero length string. Adding nonzero length test fixes this
-                            If Not IsNothing(de.Properties("FullName")) AndAlso de.Properties("FullName").Value.ToString.Length > 0 Then _
-                                NewAccount.Account_FullName = Microsoft.VisualBasic.Left(de.Properties("FullName").Value.ToString, ds.Accounts.Account_FullNameColumn.MaxLength)
-                            'Description is sometimes zero length string. Adding nonzero length test fixes this
-                            If Not IsNothing(de.Properties("Description")) AndAlso de.Properties("Description").Value.ToString.Length > 0 Then _
-                                NewAccount.Account_Description = Microsoft.VisualBasic.Left(de.Properties("Description").Value.ToString, ds.Accounts.Account_DescriptionColumn.MaxLength)
-                            userprop = CType(de.Properties("UserFlags").Value, Integer)
-                            ' UserFlags bits are &H2 disabled, &H10 locked out, &H20 password not
-                            ' required, &H40 password can't change and &H10000 password never
-                            ' expires, so the last three are inverted. For example &H10202 gives
-                            ' Disabled True, PwdRequired True and PwdExpires False.
-                            NewAccount.Account_Disabled = (userprop And &H2) <> 0
-                            NewAccount.Account_LockedOut = (userprop And &H10) <> 0
-                            NewAccount.Account_PwdRequired = Not ((userprop And &H20) <> 0)
-                            NewAccount.Account_PwdChangeable = Not ((userprop And &H40) <> 0)
-                            NewAccount.Account_PwdExpires = Not ((userprop And &H10000) <> 0)
-                            'get scid 500 for global security - to be used in checking files
-                            If Not IsNothing(de.Properties("objectSID")) Then
-                                SidString = SIDtoString(CType(de.Properties("objectSID").Value, Byte()))
-                                If SidString.EndsWith("-500") Then SID = SidString.Substring(0, SidString.Length - 4)
+                            If de.SchemaClassName = "User" Then
+                                NewAccount = ds.Accounts.NewAccountsRow
+                                NewAccount.ID_Account = ID
+                                NewAccount.Account = Microsoft.VisualBasic.Left(de.Name, ds.Accounts.AccountColumn.MaxLength)
+                                'Fullname is sometimes zero length string. Adding nonzero length test fixes this
+                                If Not IsNothing(de.Properties("FullName")) AndAlso de.Properties("FullName").Value.ToString.Length > 0 Then _
+                                    NewAccount.Account_FullName = Microsoft.VisualBasic.Left(de.Properties("FullName").Value.ToString, ds.Accounts.Account_FullNameColumn.MaxLength)
+                                'Description is sometimes zero length string. Adding nonzero length test fixes this
+                                If Not IsNothing(de.Properties("Description")) AndAlso de.Properties("Description").Value.ToString.Length > 0 Then _
+                                    NewAccount.Account_Description = Microsoft.VisualBasic.Left(de.Properties("Description").Value.ToString, ds.Accounts.Account_DescriptionColumn.MaxLength)
+                                userprop = CType(de.Properties("UserFlags").Value, Integer)
+                                ' UserFlags bits are &H2 disabled, &H10 locked out, &H20 password not
+                                ' required, &H40 password can't change and &H10000 password never
+                                ' expires, so the last three are inverted. For example &H10202 gives
+                                ' Disabled True, PwdRequired True and PwdExpires False.
+                                NewAccount.Account_Disabled = (userprop And &H2) <> 0
+                                NewAccount.Account_LockedOut = (userprop And &H10) <> 0
+                                NewAccount.Account_PwdRequired = Not ((userprop And &H20) <> 0)
+                                NewAccount.Account_PwdChangeable = Not ((userprop And &H40) <> 0)
+                                NewAccount.Account_PwdExpires = Not ((userprop And &H10000) <> 0)
+                                'get scid 500 for global security - to be used in checking files
+                                If Not IsNothing(de.Properties("objectSID")) Then
+                                    SidString = SIDtoString(CType(de.Properties("objectSID").Value, Byte()))
+                                    If SidString.EndsWith("-500") Then SID = SidString.Substring(0, SidString.Length - 4)
+                                End If
+                                ds.Accounts.AddAccountsRow(NewAccount)
                             End If
-                            ds.Accounts.AddAccountsRow(NewAccount)
-                        End If
                         Finally
                             de.Dispose()
                         End Try

@@ -332,20 +332,20 @@ Partial Public Class fmConfigure
     ''' </summary>
     Private Sub bnDbBuilder_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bnDbBuilder.Click
         Using DataConnectionDialog As New DataConnectionDialog()
-        DataSource.AddStandardDataSources(DataConnectionDialog)
-        If Microsoft.Data.ConnectionUI.DataConnectionDialog.Show(DataConnectionDialog) = Windows.Forms.DialogResult.OK Then
-            ' SelectedDataProvider.Name is the text stored as DatabaseProvider.
-            cmbProvider.Text = DataConnectionDialog.SelectedDataProvider.Name
-            tbConnect.Text = DataConnectionDialog.ConnectionString
-            cfg.SetValue(ConfigXML.Section.Application, "DatabaseProvider", cmbProvider.Text)
-            Dim ConnectionString As String
-            If cbEncrypt.Checked Then
-                ConnectionString = crypt.Encrypt(tbConnect.Text)
-            Else
-                ConnectionString = tbConnect.Text
+            DataSource.AddStandardDataSources(DataConnectionDialog)
+            If Microsoft.Data.ConnectionUI.DataConnectionDialog.Show(DataConnectionDialog) = Windows.Forms.DialogResult.OK Then
+                ' SelectedDataProvider.Name is the text stored as DatabaseProvider.
+                cmbProvider.Text = DataConnectionDialog.SelectedDataProvider.Name
+                tbConnect.Text = DataConnectionDialog.ConnectionString
+                cfg.SetValue(ConfigXML.Section.Application, "DatabaseProvider", cmbProvider.Text)
+                Dim ConnectionString As String
+                If cbEncrypt.Checked Then
+                    ConnectionString = crypt.Encrypt(tbConnect.Text)
+                Else
+                    ConnectionString = tbConnect.Text
+                End If
+                cfg.SetValue(ConfigXML.Section.Application, "ConnectionString", ConnectionString)
             End If
-            cfg.SetValue(ConfigXML.Section.Application, "ConnectionString", ConnectionString)
-        End If
         End Using
     End Sub
     Private Sub bnErrLogFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bnErrLogFile.Click
