@@ -188,13 +188,14 @@ Public Class fmPoll_Base
 
         'Wait for all of the threads to complete before exiting the thread
         For i = 0 To UBound(wait)
-            ' Work items already queued are not withdrawn here. They keep running after DoWork
-            ' exits.
             If worker.CancellationPending = True Then
                 e.Cancel = True
                 System.Threading.ThreadPool.SetMaxThreads(maxThreads, portThreads)
                 sWatch.Stop()
                 OnFormThread(Sub() Timer1.Enabled = False)
+                ' Queued work items see the cancel in StartIt and end without polling; the PCs
+                ' being polled are waited for, so that the log is not closed under them.
+                For j As Integer = i To UBound(wait) : wait(j).WaitOne(3600000, False) : Next
                 If Not IsNothing(tw) Then
                     tw.Flush()
                     tw.WriteLine("Canceled: " & Now)
@@ -213,7 +214,7 @@ Public Class fmPoll_Base
             End If
             ' Waits up to 3,600,000 ms (one hour) per PC, in list order. Cancellation is only
             ' checked before each wait, so Cancel takes effect once the PC currently waited on
-            ' signals or its hour runs out.
+            ' signals or its hour runs out, and then the PCs still being polled end.
             wait(i).WaitOne(3600000, False)
         Next
 
@@ -249,6 +250,7 @@ Public Class fmPoll_Base
     ''' </summary>
     Public Sub StartIt(ByVal State As Object)
         Dim bgParameters As bgPackage = CType(State, bgPackage)
+        If BackgroundWorker1.CancellationPending Then bgParameters.waitHandle.Set() : Exit Sub
 
         'Create a new thread to poll the PC
         Dim thInfo As New System.Threading.Thread(AddressOf Doit)

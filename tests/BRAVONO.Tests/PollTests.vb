@@ -69,6 +69,27 @@ Public Class PollTests
         Assert.Matches("(?m)^\S.* OLDPC1 Initialize Error: ", earlier)
         ' a later run that finds no PCs keeps the earlier runs' entries
         Assert.StartsWith(earlier, Poll("", 3, False, True))
+        ' a canceled run polls no PC after its log counts them (192.0.2.x answers no ping, in a second)
+        Dim log As String = Path.Combine(Path.GetTempPath, "BRAVONO_poll_test.txt")
+        Using f As New fmPoll_byList
+            f.Show()
+            Box(Of TextBox)(f, "tbList").Text = String.Join(vbCrLf, Enumerable.Range(1, 40).Select(Function(n) "192.0.2." & n))
+            Box(Of TextBox)(f, "tbLogfile").Text = log
+            Box(Of ComboBox)(f, "cmbLogLevel").SelectedIndex = 1
+            Box(Of CheckBox)(f, "cbPing").Checked = True
+            Dim settle = Sub(seconds As Integer)
+                             Dim until As Date = Now.AddSeconds(seconds)
+                             Do While Now < until OrElse Box(Of Button)(f, "bnClose").Text <> "Close"
+                                 Application.DoEvents()
+                                 Threading.Thread.Sleep(50)
+                             Loop
+                         End Sub
+            Box(Of Button)(f, "bnStart").PerformClick()
+            Threading.Thread.Sleep(2000)
+            Box(Of Button)(f, "bnClose").PerformClick()
+            settle(4)
+            Assert.EndsWith("Successfully scanned 0 out of " & Box(Of ProgressBar)(f, "pbCompleted").Value & " PCs" & vbCr & Environment.NewLine, File.ReadAllText(log))
+        End Using
     End Sub
 
     <Fact>
