@@ -77,17 +77,14 @@ Public Class PollTests
             Box(Of TextBox)(f, "tbLogfile").Text = log
             Box(Of ComboBox)(f, "cmbLogLevel").SelectedIndex = 1
             Box(Of CheckBox)(f, "cbPing").Checked = True
-            Dim settle = Sub(seconds As Integer)
-                             Dim until As Date = Now.AddSeconds(seconds)
-                             Do While Now < until OrElse Box(Of Button)(f, "bnClose").Text <> "Close"
-                                 Application.DoEvents()
-                                 Threading.Thread.Sleep(50)
-                             Loop
-                         End Sub
             Box(Of Button)(f, "bnStart").PerformClick()
             Threading.Thread.Sleep(2000)
             Box(Of Button)(f, "bnClose").PerformClick()
-            settle(4)
+            Dim until As Date = Now.AddSeconds(4)
+            Do While Now < until OrElse Box(Of Button)(f, "bnClose").Text <> "Close"
+                Application.DoEvents()
+                Threading.Thread.Sleep(50)
+            Loop
             Assert.EndsWith("Successfully scanned 0 out of " & Box(Of ProgressBar)(f, "pbCompleted").Value & " PCs" & vbCr & Environment.NewLine, File.ReadAllText(log))
         End Using
     End Sub
